@@ -1,0 +1,206 @@
+Public Class Form13
+
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        Form14.Show()
+    End Sub
+
+    Private Sub Button9_Click(sender As Object, e As EventArgs) Handles Button9.Click
+        Me.Close()
+    End Sub
+
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        ' Any runtime error jumps to L3, which reports only a type mismatch (13). A missing table
+        ' file or a short row ends the calculation with no message.
+        On Error GoTo L3
+
+        Dim sLinedb As String
+
+        ' Comparing the text to 0 converts it to Double, so empty or non-numeric text raises error
+        ' 13 here.
+        If txtValoreForzaAssialeEsterna.Text < 0 Then
+            MsgBox("Insert a proper external force value")
+            Exit Sub
+        End If
+
+        If txtPrecaricoPerMotiviFunzionali.Text < 0 Then
+            MsgBox("Insert a proper preload required for functional reasons value")
+            Exit Sub
+        End If
+        If txtValorePrecaricoAntiSlittamento.Text < 0 Then
+            MsgBox("Insert a proper clamp force required to prevent slippage value")
+            Exit Sub
+        End If
+
+
+        ' Resets a full bar so the next click fills it again.
+        If ProgressBar1.Value = ProgressBar1.Maximum Then
+            ProgressBar1.Value = ProgressBar1.Minimum
+        End If
+
+        Dim E2bul, E3bul, E4bul As Double
+        Dim k As Double
+        Dim StrDB1, StrDB2, StrDB3 As String
+
+        Dim i As Long
+        For i = 1 To 5000
+            ' The default Maximum of 100 is reached after 100 of the 5000 steps. Increment stops
+            ' at Maximum.
+            ProgressBar1.Increment(2 / 2)
+
+        Next
+
+        Dim F0bul As Double
+        Dim Sigma_p_min_8_8, Sigma_p_min_10_9, Sigma_p_min_12_9 As Double
+        Dim as_p, as_rib, as_rif As Double
+
+        F0bul = Val(txtValoreForzaAssialeEsterna.Text) + Val(txtPrecaricoPerMotiviFunzionali.Text) + Val(txtValorePrecaricoAntiSlittamento.Text)
+
+
+        Sigma_p_min_8_8 = 432
+
+        ' Required stress area, for example 10000 / 432 = 23.148, rounded to 23.15.
+        k = Math.Round(F0bul / Sigma_p_min_8_8, 2)
+
+        E2bul = Math.Sqrt(k * 4 / 3.141592653589793)
+
+
+        ' This path is relative to the current directory, which can differ from the program
+        ' folder.
+        StrDB3 = My.Computer.FileSystem.CurrentDirectory & "\database\virgola\Iso-724.txt"
+
+        Using db1Stream As New System.IO.StreamReader(StrDB3)
+
+            ' The first line of the table is a header and is skipped.
+            sLinedb = db1Stream.ReadLine()
+
+            Do While Not db1Stream.EndOfStream
+                sLinedb = db1Stream.ReadLine()
+                ' Fixed-width row: the stress area is read from columns 79 to 88, and a "*" in
+                ' column 88 marks a size that is passed over. A row shorter than 89 characters
+                ' raises an error.
+                as_p = Val(sLinedb.Substring(79, 10))
+
+                ' Rows must be in ascending area order, so the first area strictly above k is the
+                ' smallest fitting size. If no row qualifies, the box keeps its earlier text.
+                If as_p > k Then
+                    StrDB1 = sLinedb.Substring(0, 10)
+
+                    If sLinedb.Substring(88, 1) = "*" Then
+                        Continue Do
+                    Else
+                        txtBulloneSuggeritoPerClasse8.Text = StrDB1
+
+                        Exit Do
+
+                    End If
+                End If
+
+            Loop
+
+        End Using
+
+        Sigma_p_min_10_9 = 607.5
+
+        k = Math.Round(F0bul / Sigma_p_min_10_9, 2)
+
+        E4bul = Math.Sqrt(k * 4 / 3.141592653589793)
+
+
+        StrDB2 = My.Computer.FileSystem.CurrentDirectory & "\database\virgola\Iso-724.txt"
+
+        ' StrDB3 still holds the table path here. It is overwritten with a size only inside the
+        ' last loop.
+        Using db2Stream As New System.IO.StreamReader(StrDB3)
+
+            sLinedb = db2Stream.ReadLine()
+
+            Do While Not db2Stream.EndOfStream
+
+                sLinedb = db2Stream.ReadLine()
+                as_rib = Val(sLinedb.Substring(79, 10))
+
+                If as_rib > k Then
+                    StrDB2 = sLinedb.Substring(0, 10)
+
+                    If sLinedb.Substring(88, 1) = "*" Then
+                        Continue Do
+                    Else
+                        txtBulloneSuggeritoPerClasse10.Text = StrDB2
+
+                        Exit Do
+                    End If
+                End If
+
+            Loop
+
+        End Using
+
+
+        Sigma_p_min_12_9 = 729
+
+        k = Math.Round(F0bul / Sigma_p_min_12_9, 2)
+
+        E3bul = Math.Sqrt(k * 4 / 3.141592653589793)
+
+
+        StrDB1 = My.Computer.FileSystem.CurrentDirectory & "\database\virgola\Iso-724.txt"
+
+        Using db3Stream As New System.IO.StreamReader(StrDB3)
+
+            sLinedb = db3Stream.ReadLine()
+
+            Do While Not db3Stream.EndOfStream
+
+
+                sLinedb = db3Stream.ReadLine()
+
+                as_rif = Val(sLinedb.Substring(79, 10))
+
+                If as_rif > k Then
+                    StrDB3 = sLinedb.Substring(0, 10)
+
+                    If sLinedb.Substring(88, 1) = "*" Then
+                        Continue Do
+                    Else
+                        txtBulloneSuggeritoPerClasse12.Text = StrDB3
+                        Exit Do
+                    End If
+                End If
+
+            Loop
+
+        End Using
+
+L3:
+        If Err.Number = 13 Then
+            MsgBox("You've entered invalid characters")
+        End If
+    End Sub
+
+
+
+    Private Sub TextBox44_TextChanged(sender As Object, e As EventArgs) Handles txtValoreForzaAssialeEsterna.TextChanged
+        If InStr(txtValoreForzaAssialeEsterna.Text, ".") > 0 Then
+            MsgBox("Use , as decimal separator")
+        End If
+    End Sub
+
+    Private Sub Form13_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+
+    End Sub
+
+    Private Sub TextBox47_TextChanged(sender As Object, e As EventArgs) Handles txtPrecaricoPerMotiviFunzionali.TextChanged
+        If InStr(txtPrecaricoPerMotiviFunzionali.Text, ".") > 0 Then
+            MsgBox("Use , as decimal separator")
+        End If
+    End Sub
+
+    Private Sub TextBox39_TextChanged(sender As Object, e As EventArgs) Handles txtValorePrecaricoAntiSlittamento.TextChanged
+        If InStr(txtValorePrecaricoAntiSlittamento.Text, ".") > 0 Then
+            MsgBox("Use , as decimal separator")
+        End If
+    End Sub
+
+
+End Class
