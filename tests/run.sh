@@ -1,0 +1,14 @@
+#!/usr/bin/env bash
+# Installs what is needed (Debian's Mono, Xvfb, a PDF printer), builds the program and its tests, runs the tests.
+set -eu
+cd "$(dirname "$0")"
+if ! command -v mono >/dev/null || ! command -v xvfb-run >/dev/null || ! command -v lpadmin >/dev/null; then
+  apt-get update
+  DEBIAN_FRONTEND=noninteractive apt-get install -y mono-devel xvfb xauth cups printer-driver-cups-pdf
+fi
+pgrep -x cupsd >/dev/null || cupsd
+lpstat -p PDF >/dev/null 2>&1 || { lpadmin -p PDF -v cups-pdf:/ -E -P /usr/share/ppd/cups-pdf/CUPS-PDF_opt.ppd && lpadmin -d PDF; }
+dotnet build Tests.vbproj
+cd bin/Debug/net48
+LANG=it_IT.UTF-8 MONO_IOMAP=all xvfb-run -a -s "-screen 0 1600x1000x24" \
+  mono ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe Tests.dll -noshadow
