@@ -1,0 +1,74 @@
+''' <summary>Ideal bolt calculator: Form13 with the clamp-force window Form14.</summary>
+Public Class IdealBoltTests
+    Implements IDisposable
+
+    Private ReadOnly f As Form13
+
+    Public Sub New()
+        f = Forms.Form13
+        f.Show()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Forms.Form14.Close()
+        f.Close()
+    End Sub
+
+    Private Function Sizes() As String()
+        Return {f.txtBulloneSuggeritoPerClasse8.Text.Trim(), f.txtBulloneSuggeritoPerClasse10.Text.Trim(), f.txtBulloneSuggeritoPerClasse12.Text.Trim()}
+    End Function
+
+    <Fact>
+    Public Sub ClampForceWindowHandsItsResultBack()
+        Click(f.Button1)
+        Dim w = Forms.Form14
+        Assert.True(w.Visible)
+        w.txtValoreForzaTrasversaleApplicata.Text = "12000"
+        w.txtCoeffienteAttritoTraSuperfici.Text = "0,2"
+        w.txtNumeroSuperficiContatto.Text = "2"
+        Click(w.Button1)
+        Assert.Equal(30000.0, CDbl(f.txtValorePrecaricoAntiSlittamento.Text))
+        Assert.False(w.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub ClampForceWindowRejectsInvalidCharacters()
+        Click(f.Button1)
+        Dim w = Forms.Form14
+        w.txtValoreForzaTrasversaleApplicata.Text = "x"
+        w.txtCoeffienteAttritoTraSuperfici.Text = "0,2"
+        w.txtNumeroSuperficiContatto.Text = "2"
+        Assert.Equal({"You've entered invalid characters"}, Messages(Sub() Click(w.Button1)))
+        Assert.True(w.Visible)
+        Assert.Equal({"Use , as decimal separator"}, Messages(Sub() w.txtCoeffienteAttritoTraSuperfici.Text = "0.2"))
+    End Sub
+
+    <Fact>
+    Public Sub CalculateGivesTheSmallestSizePerClassPassingOverStarredRows()
+        f.txtValoreForzaAssialeEsterna.Text = "10000"
+        Assert.Empty(Messages(Sub() Click(f.Button2)))
+        Assert.Equal({"M8", "M6", "M5"}, Sizes())
+        ' 100000 N: 10.9 needs over 164,6 mm2, which M18 (192, marked '*') has; M20 follows.
+        f.txtValoreForzaAssialeEsterna.Text = "60000"
+        f.txtPrecaricoPerMotiviFunzionali.Text = "30000"
+        f.txtValorePrecaricoAntiSlittamento.Text = "10000"
+        Click(f.Button2)
+        Assert.Equal({"M20", "M20", "M16"}, Sizes())
+    End Sub
+
+    <Fact>
+    Public Sub WrongInputGivesTheCodesMessages()
+        f.txtValoreForzaAssialeEsterna.Text = "-1"
+        Assert.Equal({"Insert a proper external force value"}, Messages(Sub() Click(f.Button2)))
+        f.txtValoreForzaAssialeEsterna.Text = "0"
+        f.txtPrecaricoPerMotiviFunzionali.Text = "-1"
+        Assert.Equal({"Insert a proper preload required for functional reasons value"}, Messages(Sub() Click(f.Button2)))
+        f.txtPrecaricoPerMotiviFunzionali.Text = "0"
+        f.txtValorePrecaricoAntiSlittamento.Text = "-1"
+        Assert.Equal({"Insert a proper clamp force required to prevent slippage value"}, Messages(Sub() Click(f.Button2)))
+        Assert.Equal({"Use , as decimal separator"}, Messages(Sub() f.txtValorePrecaricoAntiSlittamento.Text = "1.5"))
+        f.txtValorePrecaricoAntiSlittamento.Text = "abc"
+        Assert.Equal({"You've entered invalid characters"}, Messages(Sub() Click(f.Button2)))
+        Assert.Equal("", f.txtBulloneSuggeritoPerClasse8.Text)
+    End Sub
+End Class
