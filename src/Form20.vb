@@ -42,7 +42,7 @@ Partial Public Class Form20
         If key IsNot Nothing Then
             Dim enc = CType(key.GetValue(nome), String)
             If enc IsNot Nothing Then
-                Dim cDateString As String = DecryptDate(enc.ToString())
+                Dim cDateString As String = Form2.DecryptDate(enc.ToString())
                 Dim [cDate] As DateTime
                 If DateTime.TryParse(cDateString, [cDate]) Then
                     ' The lite restriction applies only after 365 days have passed since the
@@ -306,6 +306,9 @@ Partial Public Class Form20
         ' A cell below RM_min turns light green and a cell above it turns tomato. A cell equal to
         ' RM_min keeps its previous colour.
         For a As Int32 = 0 To 4
+            ' A grade the table does not give shows "-" and gets no colour: comparing "-" with
+            ' RM_min would raise error 13.
+            If CStr(DataGridView1.Rows(0).Cells(a).Value) = "-" Then Continue For
             If (DataGridView1.Rows(0).Cells(a).Value) < RM_min Then
                 DataGridView1.Rows(0).Cells(a).Style.BackColor = Color.LightGreen
             ElseIf (DataGridView1.Rows(0).Cells(a).Value) < RM_min And (DataGridView1.Rows(0).Cells(a).Value) > RM_min Then
@@ -316,6 +319,7 @@ Partial Public Class Form20
         Next
 
         For a As Int32 = 0 To 4
+            If CStr(DataGridView2.Rows(0).Cells(a).Value) = "-" Then Continue For
             If (DataGridView2.Rows(0).Cells(a).Value) < RM_min Then
                 DataGridView2.Rows(0).Cells(a).Style.BackColor = Color.LightGreen
             ElseIf (DataGridView2.Rows(0).Cells(a).Value) < RM_min And (DataGridView2.Rows(0).Cells(a).Value) > RM_min Then
@@ -326,6 +330,7 @@ Partial Public Class Form20
         Next
 
         For a As Int32 = 0 To 4
+            If CStr(DataGridView3.Rows(0).Cells(a).Value) = "-" Then Continue For
             If (DataGridView3.Rows(0).Cells(a).Value) < RM_min Then
                 DataGridView3.Rows(0).Cells(a).Style.BackColor = Color.LightGreen
             ElseIf (DataGridView3.Rows(0).Cells(a).Value) < RM_min And (DataGridView3.Rows(0).Cells(a).Value) > RM_min Then
@@ -336,6 +341,7 @@ Partial Public Class Form20
         Next
 
         For a As Int32 = 0 To 4
+            If CStr(DataGridView4.Rows(0).Cells(a).Value) = "-" Then Continue For
             If (DataGridView4.Rows(0).Cells(a).Value) < RM_min Then
                 DataGridView4.Rows(0).Cells(a).Style.BackColor = Color.LightGreen
             ElseIf (DataGridView4.Rows(0).Cells(a).Value) < RM_min And (DataGridView4.Rows(0).Cells(a).Value) > RM_min Then
@@ -433,6 +439,31 @@ err1:
                 I = I + 1
             Loop
         End Using
+    End Sub
+
+    ''' <summary>
+    ''' Reads data line J + the picked index of the tolerance table (the line the pick was listed
+    ''' from) and sets the pitch in mm, TD2 of grades 4 to 8 and EI of G and H in micrometres, as
+    ''' Button3 divides them by 1000. CDbl reads the ',' decimal separator of the pitch.
+    ''' </summary>
+    Private Sub ListBox1_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles ListBox1.SelectedIndexChanged
+        If ListBox1.SelectedIndex < 0 Then Return
+        Dim fname As String = My.Computer.FileSystem.CurrentDirectory & "\database\virgola\tabella-tolleranze-filetto.txt"
+        Using objReader As New StreamReader(fname)
+            ' The header line, then data lines 1 to J + SelectedIndex.
+            line = objReader.ReadLine
+            For n As Integer = 1 To J + ListBox1.SelectedIndex
+                line = objReader.ReadLine
+            Next
+        End Using
+        passo = CDbl(line.Substring(0, 7))
+        TD2m4 = CDbl(line.Substring(30, 8))
+        TD2m5 = CDbl(line.Substring(40, 8))
+        TD2m6 = CDbl(line.Substring(50, 8))
+        TD2m7 = CDbl(line.Substring(60, 8))
+        TD2m8 = CDbl(line.Substring(70, 8))
+        Gmadrevite = CDbl(line.Substring(80, 8))
+        Hmadrevite = CDbl(line.Substring(90, 8))
     End Sub
 
 End Class

@@ -55,4 +55,26 @@ Partial Public Class Form8
     Private Sub Form8_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
  
     End Sub
+    ' Results of Form8_Load that the fatigue and thermal checks read again later.
+    Private Crigidezza As Double
+    Private Fa As Double
+    Private Fmean As Double
+    Private Sigmaa As Double
+    Private Sigmamean As Double
+    Private SigmaFi As Double
+    Private SigmaRottura As Double
+    Private Slope As Double
+    Private Kt As Double
+    Private Pyeldx As Double
+    ' Image of Panel14 taken by btnCaptureAndPrintPanel14, printed by PrintDocPanel14.
+    Private controlImagePanel14 As Bitmap
+    Private totalPages As Integer
+
+    Private Sub btnSaveTextReport_Click(sender As Object, e As EventArgs) Handles btnSaveTextReport.Click
+        Form28.Show()
+    End Sub
+
+    Private Sub btnSaveDxf_Click(sender As Object, e As EventArgs) Handles btnSaveDxf.Click
+        Form29.Show()
+    End Sub
 End Class
