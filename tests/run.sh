@@ -1,10 +1,10 @@
 #!/usr/bin/env bash
-# Installs what is needed (Debian's Mono, Xvfb, a PDF printer), builds the program and its tests, runs the tests.
+# Installs what is needed (Debian's Mono, Xvfb, a PDF printer and pdftotext to read what it printed), builds the program and its tests, runs the tests.
 set -eu
 cd "$(dirname "$0")"
-if ! command -v mono >/dev/null || ! command -v xvfb-run >/dev/null || ! command -v lpadmin >/dev/null; then
+if ! command -v mono >/dev/null || ! command -v xvfb-run >/dev/null || ! command -v lpadmin >/dev/null || ! command -v pdftotext >/dev/null; then
   apt-get update
-  DEBIAN_FRONTEND=noninteractive apt-get install -y mono-devel xvfb xauth cups printer-driver-cups-pdf
+  DEBIAN_FRONTEND=noninteractive apt-get install -y mono-devel xvfb xauth cups printer-driver-cups-pdf poppler-utils
 fi
 pgrep -x cupsd >/dev/null || cupsd
 lpstat -p PDF >/dev/null 2>&1 || { lpadmin -p PDF -v cups-pdf:/ -E -P /usr/share/ppd/cups-pdf/CUPS-PDF_opt.ppd && lpadmin -d PDF; }
