@@ -45,26 +45,10 @@ Public Class Form4
         txtClasseResistenza.Text = Trim(codice)
         txtLimiteRottura.Text = Val(rottura)
         txtLimiteSnervamento.Text = Val(snervamento)
-        MostraStressAmmissibile()
     End Sub
 
     Private Sub txtCoefficienteSicurezza_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtCoefficienteSicurezza.TextChanged
         If InStr(txtCoefficienteSicurezza.Text, ".") > 0 Then MsgBox("Use , as decimal separator")
-        MostraStressAmmissibile()
-    End Sub
-
-    ''' <summary>
-    ''' Shows the target stress (Rp x 0,9 x safety factor) while both boxes hold numbers, else
-    ''' leaves it empty. SAVE checks the safety factor before handing the values to Form2.
-    ''' </summary>
-    Private Sub MostraStressAmmissibile()
-        Dim rp As Double
-        Dim sf As Double
-        If Double.TryParse(txtLimiteSnervamento.Text, rp) AndAlso Double.TryParse(txtCoefficienteSicurezza.Text, sf) Then
-            txtStressAmmissibile.Text = Math.Round(rp * 0.9 * sf, 2)
-        Else
-            txtStressAmmissibile.Text = ""
-        End If
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
