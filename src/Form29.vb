@@ -78,6 +78,10 @@ Public Class Form29
         ' existing file of the same name. An empty name gives a file called ".dxf".
         FullPath = My.Computer.FileSystem.CurrentDirectory & "\dxf-files\" & TxtProgetto.Text & ".dxf"
         '***********************************************
+        ' DXF reals take a decimal point whatever the user's culture (it_IT would write 2,5).
+        Dim userCulture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = Globalization.CultureInfo.InvariantCulture
+        Try
         Using writer As New System.IO.StreamWriter(FullPath)
 
             ''TOP BOUNDARY
@@ -115,9 +119,14 @@ Public Class Form29
             writer.WriteLine("72")
             writer.WriteLine("65")
             writer.WriteLine("73")
-            writer.WriteLine("0")
+            writer.WriteLine("2")
             writer.WriteLine("40")
-            writer.WriteLine("0.5,-0.25")
+            writer.WriteLine("0.75")
+            ' One real per group: the pattern length (40), then each dash (49, + drawn, - gap).
+            writer.WriteLine("49")
+            writer.WriteLine("0.5")
+            writer.WriteLine("49")
+            writer.WriteLine("-0.25")
             writer.WriteLine("0")
             writer.WriteLine("ENDTAB")
             writer.WriteLine("0")
@@ -1202,6 +1211,9 @@ IF_VERIFICATION:
 
 
         End Using
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = userCulture
+        End Try
         ' Shown only after End Using has flushed and closed the file. Any exception raised earlier
         ' skips it.
         MessageBox.Show("File DXF successfully created!", "Information", MessageBoxButtons.OK, MessageBoxIcon.Information)

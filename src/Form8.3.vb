@@ -187,7 +187,7 @@ Partial Public Class Form8
             Dim GoodmanFactor As Double
             ' Slope is the value computed in the TextBox48 block, or the one left from an earlier
             ' run.
-            GoodmanFactor = (1 - SigmaFi / SigmaRottura) / (1 / dum) + Slope / (SigmaRottura)
+            GoodmanFactor = (1 - SigmaFi / SigmaRottura) / (1 / dum + Slope / SigmaRottura)
             SeGoodman = GoodmanFactor / Sigmaa
 
         End If
