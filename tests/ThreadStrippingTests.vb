@@ -56,6 +56,22 @@ Public Class ThreadStrippingTests
     End Sub
 
     <Fact>
+    Public Sub GradesWithoutToleranceShowADashAndNoColour()
+        Forms.Form20.Show()
+        Dim f = TypeM20(Forms.Form20)
+        ' A pitch picked in the range of diameter 3 (0,35: no TD2 for grades 7 and 8) stays picked
+        ' when the diameter becomes 20 again.
+        f.TextBox40.Text = "3"
+        Pick(f.ListBox1, "0,35")
+        f.TextBox40.Text = "20"
+        Assert.Empty(Messages(Sub() Click(f.Button3)))
+        For Each grid In {f.DataGridView1, f.DataGridView2, f.DataGridView3, f.DataGridView4}
+            Assert.Equal({"-", "-"}, {CStr(grid.Rows(0).Cells(3).Value), CStr(grid.Rows(0).Cells(4).Value)})
+            Assert.NotEqual(Drawing.Color.Empty, grid.Rows(0).Cells(2).Style.BackColor)
+        Next
+    End Sub
+
+    <Fact>
     Public Sub CalculateChecksItsInputs()
         Dim f = TypeM20(Forms.Form20)
         f.Show()
