@@ -11,10 +11,10 @@ Partial Public Class Form2
     Private Sub TextBox45_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtDiametroBullone.TextChanged
         ' The outer diameter is taken as 1.5 times the bolt diameter. For example, 10 gives 15.
         ' Val returns 0 for empty or non-numeric text, so both derived boxes then show 0.
-        txtDiametroEsterno.Text = Val(txtDiametroBullone.Text) * 1.5
+        txtDiametroEsterno.Text = Val(Replace(txtDiametroBullone.Text, Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, ".")) * 1.5
         ' This is the ring between the outer diameter (1.5·d) and the bolt diameter (d), with pi
         ' taken as 3.14. For d = 10: 7.5·7.5·3.14 = 176.625, minus 5·5·3.14 = 78.5, gives 98.125.
-        txtAreaContattoSottoTesta.Text = Val(txtDiametroBullone.Text) / 2 * 1.5 * (Val(txtDiametroBullone.Text) / 2 * 1.5) * 3.14 - Val(txtDiametroBullone.Text) / 2 * (Val(txtDiametroBullone.Text) / 2) * 3.14
+        txtAreaContattoSottoTesta.Text = Val(Replace(txtDiametroBullone.Text, Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, ".")) / 2 * 1.5 * (Val(Replace(txtDiametroBullone.Text, Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, ".")) / 2 * 1.5) * 3.14 - Val(Replace(txtDiametroBullone.Text, Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, ".")) / 2 * (Val(Replace(txtDiametroBullone.Text, Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, ".")) / 2) * 3.14
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -252,9 +252,9 @@ Partial Public Class Form2
 
                     writer.WriteLine("Poject name:                        ")
 
-                    ' The loader reads each value from character 36 onward, so the label padding
-                    ' fixes where values start. Changing a label's width shifts what the loader
-                    ' picks up.
+                    ' The loader reads each value from where its label ends (character 37, 38 for a
+                    ' thickness), so the label padding fixes where values start. Changing a label's
+                    ' width shifts what the loader picks up.
                     writer.WriteLine("Bolt diameter:                      " & txtDiametroBullone.Text)
                     writer.WriteLine("Thread pitch:                       " & txtPassoFiletto.Text)
                     writer.WriteLine("Thread pitch diameter:              " & txtDiametroPrimitivo.Text)
@@ -393,72 +393,70 @@ Partial Public Class Form2
         ' Assicurati che ci siano abbastanza righe nel file
         If lines.Length >= 53 Then
             ' Assegna il testo alle text box corrispondenti
-            txtDiametroBullone.Text = Mid(lines(1), 36, 12).Trim()
-            ' Mid is 1-based and takes at most 12 characters from position 36. Longer values are
-            ' cut, and a line shorter than 36 characters yields empty text. From here on values
-            ' are not trimmed, so any spaces inside the window stay in the text.
-            txtPassoFiletto.Text = Mid(lines(2), 36, 12).Trim()
-            txtDiametroPrimitivo.Text = Mid(lines(3), 36, 12)
-            txtDiametroNocciolo.Text = Mid(lines(4), 36, 12)
-            txtAreaResistente.Text = Mid(lines(5), 36, 12)
-            AreaGambo.Text = Mid(lines(6), 36, 12)
-            txtClasseResistenza.Text = Mid(lines(7), 36, 12)
-            txtLimiteRottura.Text = Mid(lines(8), 36, 12)
-            txtLimiteSnervamento.Text = Mid(lines(9), 36, 12)
-            txtStressAmmissibile.Text = Mid(lines(10), 36, 12)
-            txtModuloElasticita.Text = Mid(lines(11), 36, 12)
+            txtDiametroBullone.Text = Mid(lines(1), 37).Trim()
+            ' Mid is 1-based and takes the rest of the line from position 37, right after the
+            ' 36-character label (38 for the thickness labels); a shorter line yields empty text.
+            txtPassoFiletto.Text = Mid(lines(2), 37).Trim()
+            txtDiametroPrimitivo.Text = Mid(lines(3), 37)
+            txtDiametroNocciolo.Text = Mid(lines(4), 37)
+            txtAreaResistente.Text = Mid(lines(5), 37)
+            AreaGambo.Text = Mid(lines(6), 37)
+            txtClasseResistenza.Text = Mid(lines(7), 37)
+            txtLimiteRottura.Text = Mid(lines(8), 37)
+            txtLimiteSnervamento.Text = Mid(lines(9), 37)
+            txtStressAmmissibile.Text = Mid(lines(10), 37)
+            txtModuloElasticita.Text = Mid(lines(11), 37)
             ' These two saved values must be assigned after the bolt diameter. Setting the
             ' diameter triggers the recalculation in its TextChanged handler, and these lines then
             ' replace the computed results with the saved ones.
-            txtDiametroEsterno.Text = Mid(lines(12), 36, 12)
-            txtAreaContattoSottoTesta.Text = Mid(lines(13), 36, 12)
-            txtLunghezzaBullone.Text = Mid(lines(14), 36, 12)
-            txtLunghezzaFilettatura.Text = Mid(lines(15), 36, 12)
+            txtDiametroEsterno.Text = Mid(lines(12), 37)
+            txtAreaContattoSottoTesta.Text = Mid(lines(13), 37)
+            txtLunghezzaBullone.Text = Mid(lines(14), 37)
+            txtLunghezzaFilettatura.Text = Mid(lines(15), 37)
 
-            ' Section names get a 24-character window, while numeric cells get 12. The grid must
-            ' already have at least five rows for indexes 0–4.
-            DataGridView1.Rows(0).Cells(0).Value = Mid(lines(16), 36, 24)
-            DataGridView1.Rows(0).Cells(1).Value = Mid(lines(17), 36, 12)
-            DataGridView1.Rows(0).Cells(2).Value = Mid(lines(18), 36, 12)
-            DataGridView1.Rows(0).Cells(3).Value = Mid(lines(19), 36, 12)
-            DataGridView1.Rows(0).Cells(4).Value = Mid(lines(20), 36, 12)
-            DataGridView1.Rows(0).Cells(5).Value = Mid(lines(21), 36, 12)
+            ' The grid must already have at least five rows for indexes 0–4.
+            DataGridView1.Rows(0).Cells(0).Value = Mid(lines(16), 37)
+            DataGridView1.Rows(0).Cells(1).Value = Mid(lines(17), 37)
+            DataGridView1.Rows(0).Cells(2).Value = Mid(lines(18), 38)
+            DataGridView1.Rows(0).Cells(3).Value = Mid(lines(19), 37)
+            DataGridView1.Rows(0).Cells(4).Value = Mid(lines(20), 37)
+            DataGridView1.Rows(0).Cells(5).Value = Mid(lines(21), 37)
 
-            DataGridView1.Rows(1).Cells(0).Value = Mid(lines(22), 36, 24)
-            DataGridView1.Rows(1).Cells(1).Value = Mid(lines(23), 36, 12)
-            DataGridView1.Rows(1).Cells(2).Value = Mid(lines(24), 36, 12)
-            DataGridView1.Rows(1).Cells(3).Value = Mid(lines(25), 36, 12)
-            DataGridView1.Rows(1).Cells(4).Value = Mid(lines(26), 36, 12)
-            DataGridView1.Rows(1).Cells(5).Value = Mid(lines(27), 36, 12)
+            DataGridView1.Rows(1).Cells(0).Value = Mid(lines(22), 37)
+            DataGridView1.Rows(1).Cells(1).Value = Mid(lines(23), 37)
+            DataGridView1.Rows(1).Cells(2).Value = Mid(lines(24), 38)
+            DataGridView1.Rows(1).Cells(3).Value = Mid(lines(25), 37)
+            DataGridView1.Rows(1).Cells(4).Value = Mid(lines(26), 37)
+            DataGridView1.Rows(1).Cells(5).Value = Mid(lines(27), 37)
 
-            DataGridView1.Rows(2).Cells(0).Value = Mid(lines(28), 36, 24)
-            DataGridView1.Rows(2).Cells(1).Value = Mid(lines(29), 36, 12)
-            DataGridView1.Rows(2).Cells(2).Value = Mid(lines(30), 36, 12)
-            DataGridView1.Rows(2).Cells(3).Value = Mid(lines(31), 36, 12)
-            DataGridView1.Rows(2).Cells(4).Value = Mid(lines(32), 36, 12)
-            DataGridView1.Rows(2).Cells(5).Value = Mid(lines(33), 36, 12)
+            DataGridView1.Rows(2).Cells(0).Value = Mid(lines(28), 37)
+            DataGridView1.Rows(2).Cells(1).Value = Mid(lines(29), 37)
+            DataGridView1.Rows(2).Cells(2).Value = Mid(lines(30), 38)
+            DataGridView1.Rows(2).Cells(3).Value = Mid(lines(31), 37)
+            DataGridView1.Rows(2).Cells(4).Value = Mid(lines(32), 37)
+            DataGridView1.Rows(2).Cells(5).Value = Mid(lines(33), 37)
 
-            DataGridView1.Rows(3).Cells(0).Value = Mid(lines(34), 36, 24)
-            DataGridView1.Rows(3).Cells(1).Value = Mid(lines(35), 36, 12)
-            DataGridView1.Rows(3).Cells(2).Value = Mid(lines(36), 36, 12)
-            DataGridView1.Rows(3).Cells(3).Value = Mid(lines(37), 36, 12)
-            DataGridView1.Rows(3).Cells(4).Value = Mid(lines(38), 36, 12)
-            DataGridView1.Rows(3).Cells(5).Value = Mid(lines(39), 36, 12)
+            DataGridView1.Rows(3).Cells(0).Value = Mid(lines(34), 37)
+            DataGridView1.Rows(3).Cells(1).Value = Mid(lines(35), 37)
+            DataGridView1.Rows(3).Cells(2).Value = Mid(lines(36), 38)
+            DataGridView1.Rows(3).Cells(3).Value = Mid(lines(37), 37)
+            DataGridView1.Rows(3).Cells(4).Value = Mid(lines(38), 37)
+            DataGridView1.Rows(3).Cells(5).Value = Mid(lines(39), 37)
 
-            DataGridView1.Rows(4).Cells(0).Value = Mid(lines(40), 36, 24)
-            DataGridView1.Rows(4).Cells(1).Value = Mid(lines(41), 36, 12)
-            DataGridView1.Rows(4).Cells(2).Value = Mid(lines(42), 36, 12)
-            DataGridView1.Rows(4).Cells(3).Value = Mid(lines(43), 36, 12)
-            DataGridView1.Rows(4).Cells(4).Value = Mid(lines(44), 36, 12)
-            DataGridView1.Rows(4).Cells(5).Value = Mid(lines(45), 36, 12)
+            DataGridView1.Rows(4).Cells(0).Value = Mid(lines(40), 37)
+            DataGridView1.Rows(4).Cells(1).Value = Mid(lines(41), 37)
+            DataGridView1.Rows(4).Cells(2).Value = Mid(lines(42), 38)
+            DataGridView1.Rows(4).Cells(3).Value = Mid(lines(43), 37)
+            DataGridView1.Rows(4).Cells(4).Value = Mid(lines(44), 37)
+            DataGridView1.Rows(4).Cells(5).Value = Mid(lines(45), 37)
 
-            txtCoefficienteAttritoSottoTesta.Text = Mid(lines(46), 36, 12)
-            txtCoefficienteAttritoFiletto.Text = Mid(lines(47), 36, 12)
-            txtCoppiaPrevalicazione.Text = Mid(lines(48), 36, 12)
-            txtTighteningFactor.Text = Mid(lines(49), 36, 12)
-            txtValoreForzaAssialeEsterna.Text = Mid(lines(50), 36, 12)
-            txtPrecaricoPerMotiviFunzionali.Text = Mid(lines(51), 36, 12)
-            txtValorePrecaricoEvitareSlittamento.Text = Mid(lines(52), 36, 12)
+            txtCoefficienteAttritoSottoTesta.Text = Mid(lines(46), 37)
+            txtCoefficienteAttritoFiletto.Text = Mid(lines(47), 37)
+            txtCoppiaPrevalicazione.Text = Mid(lines(48), 37)
+            txtTighteningFactor.Text = Mid(lines(49), 37)
+            txtValoreForzaAssialeEsterna.Text = Mid(lines(50), 37)
+            txtPrecaricoPerMotiviFunzionali.Text = Mid(lines(51), 37)
+            txtValorePrecaricoEvitareSlittamento.Text = Mid(lines(52), 37)
         Else
             ' Se il file non ha abbastanza righe, mostra un messaggio d'errore
             MessageBox.Show("This file doesn't work.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)

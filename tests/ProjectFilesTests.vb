@@ -38,23 +38,30 @@ Public Class ProjectFilesTests
     End Function
 
     <Fact>
-    Public Sub SavedProjectLoadsBackIntoAFreshForm2()
-        Dim file = TempFile()
-        Assert.Equal({"File successfully saved."}, ChooseFile(Sub() Click(TypeM20().Button12), file))
-        Assert.Equal(53, IO.File.ReadAllLines(file).Length)
-        CloseAll()
-        Dim f = Forms.Form2
-        f.Show()
-        Assert.Empty(ChooseFile(Sub() Click(f.Button13), file))
-        ' Each value is read from character 36, one before where the 36-character labels end: the loader
-        ' keeps that space, except for the diameter and the pitch, which it trims. The thickness labels are
-        ' one character longer, so their values keep two spaces. Names take 24 characters, numbers 12.
-        Assert.Equal({"20", "2,5", " 18,376", " 16,933", " 245", " 314,16", " 8.8", " 800", " 640", " 432", " 210000", " 30",
-                      " 392,5", " 80", " 46", " 0,12", " 0,12", " 0", " 1,6", " 20000", " 10000", " 0"}, Boxes(f))
-        Assert.Equal({" Plate 1", " 40", "  20", " 210000", " 470", " 22"}, Row(f, 0))
-        Assert.Equal({" Plate 2", " 40", "  20", " 210000", " 470", " 22"}, Row(f, 1))
-        For r = 2 To 4
-            Assert.Equal({" Section " & (r + 1), " 0", "  0", " 0", " 0", " 0"}, Row(f, r))
+    Public Sub SavedProjectLoadsBackIntoAFreshForm2AndSavesTheSameFile()
+        Dim typed = TypeM20()
+        ' Values longer than 11 characters, and a thickness, whose label is one character longer.
+        typed.txtAreaContattoSottoTesta.Text = "784,026612345"
+        typed.DataGridView1.Rows(1).Cells(0).Value = "Plate 2, steel S355JR, 25,5 mm thick"
+        typed.DataGridView1.Rows(1).Cells(2).Value = "25,5"
+        Dim boxesTyped = Boxes(typed)
+        Dim rowsTyped = Enumerable.Range(0, 5).Select(Function(r) Row(typed, r)).ToList()
+        Dim first = TempFile()
+        Assert.Equal({"File successfully saved."}, ChooseFile(Sub() Click(typed.Button12), first))
+        Assert.Equal(53, IO.File.ReadAllLines(first).Length)
+        Dim saved = first
+        For round = 1 To 2
+            CloseAll()
+            Dim f = Forms.Form2
+            f.Show()
+            Assert.Empty(ChooseFile(Sub() Click(f.Button13), saved))
+            Assert.Equal(boxesTyped, Boxes(f))
+            For r = 0 To 4
+                Assert.Equal(rowsTyped(r), Row(f, r))
+            Next
+            saved = TempFile()
+            Assert.Equal({"File successfully saved."}, ChooseFile(Sub() Click(f.Button12), saved))
+            Assert.Equal(IO.File.ReadAllBytes(first), IO.File.ReadAllBytes(saved))
         Next
     End Sub
 
