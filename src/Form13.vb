@@ -54,7 +54,7 @@ Public Class Form13
         Dim Sigma_p_min_8_8, Sigma_p_min_10_9, Sigma_p_min_12_9 As Double
         Dim as_p, as_rib, as_rif As Double
 
-        F0bul = Val(txtValoreForzaAssialeEsterna.Text) + Val(txtPrecaricoPerMotiviFunzionali.Text) + Val(txtValorePrecaricoAntiSlittamento.Text)
+        F0bul = Val(Replace(txtValoreForzaAssialeEsterna.Text, Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, ".")) + Val(Replace(txtPrecaricoPerMotiviFunzionali.Text, Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, ".")) + Val(Replace(txtValorePrecaricoAntiSlittamento.Text, Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, "."))
 
 
         Sigma_p_min_8_8 = 432
@@ -79,7 +79,7 @@ Public Class Form13
                 ' Fixed-width row: the stress area is read from columns 79 to 88, and a "*" in
                 ' column 88 marks a size that is passed over. A row shorter than 89 characters
                 ' raises an error.
-                as_p = Val(sLinedb.Substring(79, 10))
+                as_p = Val(Replace(sLinedb.Substring(79, 10), Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, "."))
 
                 ' Rows must be in ascending area order, so the first area strictly above k is the
                 ' smallest fitting size. If no row qualifies, the box keeps its earlier text.
@@ -118,7 +118,7 @@ Public Class Form13
             Do While Not db2Stream.EndOfStream
 
                 sLinedb = db2Stream.ReadLine()
-                as_rib = Val(sLinedb.Substring(79, 10))
+                as_rib = Val(Replace(sLinedb.Substring(79, 10), Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, "."))
 
                 If as_rib > k Then
                     StrDB2 = sLinedb.Substring(0, 10)
@@ -155,7 +155,7 @@ Public Class Form13
 
                 sLinedb = db3Stream.ReadLine()
 
-                as_rif = Val(sLinedb.Substring(79, 10))
+                as_rif = Val(Replace(sLinedb.Substring(79, 10), Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, "."))
 
                 If as_rif > k Then
                     StrDB3 = sLinedb.Substring(0, 10)

@@ -333,21 +333,21 @@ Err_Handler:
 
     Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged
         If RadioButton1.Checked = True Then
-            txtDiametroEsterno.Text = Val(txtDiametroBullone.Text) * 1.5
-            txtAreaContattoSottoTesta.Text = (Val(txtDiametroBullone.Text) / 2) * 1.5 * ((Val(txtDiametroBullone.Text) / 2) * 1.5) * 3.14 - (Val(txtDiametroBullone.Text) / 2) * ((Val(txtDiametroBullone.Text) / 2)) * 3.14
+            txtDiametroEsterno.Text = Val(Replace(txtDiametroBullone.Text, Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, ".")) * 1.5
+            txtAreaContattoSottoTesta.Text = (Val(Replace(txtDiametroBullone.Text, Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, ".")) / 2) * 1.5 * ((Val(Replace(txtDiametroBullone.Text, Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, ".")) / 2) * 1.5) * 3.14 - (Val(Replace(txtDiametroBullone.Text, Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, ".")) / 2) * ((Val(Replace(txtDiametroBullone.Text, Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, ".")) / 2)) * 3.14
         End If
     End Sub
 
     Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton2.CheckedChanged
         If RadioButton2.Checked = True Then
-            txtDiametroEsterno.Text = Val(txtDiametroBullone.Text) * 1.5
+            txtDiametroEsterno.Text = Val(Replace(txtDiametroBullone.Text, Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, ".")) * 1.5
             txtAreaContattoSottoTesta.Text = (txtDiametroBullone.Text / 2) * 1.5 * ((txtDiametroBullone.Text / 2) * 1.5) * 3.14 - (txtDiametroBullone.Text / 2) * ((txtDiametroBullone.Text / 2)) * 3.14
         End If
     End Sub
 
     Private Sub RadioButton3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton3.CheckedChanged
         If RadioButton3.Checked = True Then
-            txtDiametroEsterno.Text = Val(txtDiametroBullone.Text) * 1.87
+            txtDiametroEsterno.Text = Val(Replace(txtDiametroBullone.Text, Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, ".")) * 1.87
             txtAreaContattoSottoTesta.Text = (txtDiametroBullone.Text / 2) * 1.87 * ((txtDiametroBullone.Text / 2) * 1.87) * 3.14 - (txtDiametroBullone.Text / 2) * ((txtDiametroBullone.Text / 2)) * 3.14
         End If
     End Sub

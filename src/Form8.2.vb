@@ -131,7 +131,7 @@ Partial Public Class Form8
 
         ' Rows 0–2 use CDbl, so an empty or non-numeric thickness there raises error 13. Rows 3–5
         ' use Val, so blanks there count as 0. Row 6 is not part of the total.
-        txtSpessoreTotaleGiunto.Text = CDbl(Form2.DataGridView1.Rows.Item(0).Cells(2).Value) + CDbl(Form2.DataGridView1.Rows.Item(1).Cells(2).Value) + CDbl(Form2.DataGridView1.Rows.Item(2).Cells(2).Value) + Val(Form2.DataGridView1.Rows.Item(3).Cells(2).Value) + Val(Form2.DataGridView1.Rows.Item(4).Cells(2).Value) + Val(Form2.DataGridView1.Rows.Item(5).Cells(2).Value)
+        txtSpessoreTotaleGiunto.Text = CDbl(Form2.DataGridView1.Rows.Item(0).Cells(2).Value) + CDbl(Form2.DataGridView1.Rows.Item(1).Cells(2).Value) + CDbl(Form2.DataGridView1.Rows.Item(2).Cells(2).Value) + Val(Replace(Form2.DataGridView1.Rows.Item(3).Cells(2).Value, Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, ".")) + Val(Replace(Form2.DataGridView1.Rows.Item(4).Cells(2).Value, Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, ".")) + Val(Replace(Form2.DataGridView1.Rows.Item(5).Cells(2).Value, Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, "."))
         Dim L As Double = CDbl(txtSpessoreTotaleGiunto.Text)
 
         ' This is the circle area on the pitch diameter. Example: 9.026 gives 63.99 mm².
@@ -169,7 +169,7 @@ Partial Public Class Form8
             ' Layer stiffness is c × (π·a²/4 − AreaGambo) / b. Example: a 30, c 210000, AreaGambo
             ' 78.5, b 10 gives 628.36 × 210000 / 10 ≈ 13195560 N/mm. Ks is computed from the
             ' rounded text just written, so the text must be set first.
-            txtRigidezzaSez1.Text = Math.Round((c1 * (Val((a1 * a1) * 3.141592653589793 / 4) - Val(Form2.AreaGambo.Text))) / b1)
+            txtRigidezzaSez1.Text = Math.Round((c1 * (Val((a1 * a1) * 3.141592653589793 / 4) - Val(Replace(Form2.AreaGambo.Text, Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, ".")))) / b1)
             Ks1 = 1 / CDbl(txtRigidezzaSez1.Text)
 
         End If
@@ -187,7 +187,7 @@ Partial Public Class Form8
             txtRigidezzaSez2.Text = Math.Round((c2 * 8) * CDbl(Form2.AreaGambo.Text) / b2)
             Ks2 = 1 / CDbl(txtRigidezzaSez2.Text)
         Else
-            txtRigidezzaSez2.Text = Math.Round((c2 * (Val((a2 * a2) * 3.141592653589793 / 4) - Val(Form2.AreaGambo.Text))) / b2)
+            txtRigidezzaSez2.Text = Math.Round((c2 * (Val((a2 * a2) * 3.141592653589793 / 4) - Val(Replace(Form2.AreaGambo.Text, Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, ".")))) / b2)
             Ks2 = 1 / CDbl(txtRigidezzaSez2.Text)
 
         End If
@@ -205,7 +205,7 @@ Partial Public Class Form8
             txtRigidezzaSez3.Text = Math.Round((c3 * 8) * CDbl(Form2.AreaGambo.Text) / b3)
             Ks3 = 1 / CDbl(txtRigidezzaSez3.Text)
         Else
-            txtRigidezzaSez3.Text = Math.Round((c3 * (Val((a3 * a3) * 3.141592653589793 / 4) - Val(Form2.AreaGambo.Text))) / b3)
+            txtRigidezzaSez3.Text = Math.Round((c3 * (Val((a3 * a3) * 3.141592653589793 / 4) - Val(Replace(Form2.AreaGambo.Text, Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, ".")))) / b3)
             Ks3 = 1 / CDbl(txtRigidezzaSez3.Text)
 
         End If
@@ -225,7 +225,7 @@ Partial Public Class Form8
             txtRigidezzaSez4.Text = Math.Round((c4 * 8) * CDbl(Form2.AreaGambo.Text) / b4)
             Ks4 = 1 / CDbl(txtRigidezzaSez4.Text)
         Else
-            txtRigidezzaSez4.Text = Math.Round((c4 * (Val((a4 * a4) * 3.141592653589793 / 4) - Val(Form2.AreaGambo.Text))) / b4)
+            txtRigidezzaSez4.Text = Math.Round((c4 * (Val((a4 * a4) * 3.141592653589793 / 4) - Val(Replace(Form2.AreaGambo.Text, Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, ".")))) / b4)
             Ks4 = 1 / CDbl(txtRigidezzaSez4.Text)
 
         End If
@@ -244,7 +244,7 @@ Partial Public Class Form8
             txtRigidezzaSez5.Text = Math.Round((c5 * 8) * CDbl(Form2.AreaGambo.Text) / b5)
             Ks5 = 1 / CDbl(txtRigidezzaSez5.Text)
         Else
-            txtRigidezzaSez5.Text = Math.Round((c5 * (Val((a5 * a5) * 3.141592653589793 / 4) - Val(Form2.AreaGambo.Text))) / b5)
+            txtRigidezzaSez5.Text = Math.Round((c5 * (Val((a5 * a5) * 3.141592653589793 / 4) - Val(Replace(Form2.AreaGambo.Text, Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, ".")))) / b5)
             Ks5 = 1 / CDbl(txtRigidezzaSez5.Text)
 
         End If
@@ -262,7 +262,7 @@ Partial Public Class Form8
             txtRigidezzaSez6.Text = Math.Round((c6 * 8) * CDbl(Form2.AreaGambo.Text) / b6)
             Ks6 = 1 / CDbl(txtRigidezzaSez6.Text)
         Else
-            txtRigidezzaSez6.Text = Math.Round((c6 * (Val((a6 * a6) * 3.141592653589793 / 4) - Val(Form2.AreaGambo.Text))) / b6)
+            txtRigidezzaSez6.Text = Math.Round((c6 * (Val((a6 * a6) * 3.141592653589793 / 4) - Val(Replace(Form2.AreaGambo.Text, Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, ".")))) / b6)
             Ks6 = 1 / CDbl(txtRigidezzaSez6.Text)
 
         End If

@@ -55,6 +55,18 @@ Public Class BoltedJointTests
         Assert.Equal(18.7 * 18.7 * 3.14 - 314, CDbl(f.txtAreaContattoSottoTesta.Text), 6)
         f.RadioButton2.Checked = True
         Assert.Equal(30.0, CDbl(f.txtDiametroEsterno.Text))
+        ' A 1/2" bolt, 12,7 mm: 19,05 and 9,525^2 x 3,14 - 6,35^2 x 3,14, on typing it and on picking the hexagon head again.
+        Dim hexagon = Sub()
+                          Assert.Equal(19.05, CDbl(f.txtDiametroEsterno.Text), 6)
+                          Assert.Equal(158.27, CDbl(f.txtAreaContattoSottoTesta.Text), 2)
+                      End Sub
+        f.txtDiametroBullone.Text = "12,7"
+        hexagon()
+        f.RadioButton3.Checked = True
+        f.RadioButton1.Checked = True
+        hexagon()
+        f.txtDiametroBullone.Text = ""
+        Assert.Equal({"0", "0"}, {f.txtDiametroEsterno.Text, f.txtAreaContattoSottoTesta.Text})
     End Sub
 
     <Fact>

@@ -48,6 +48,16 @@ Public Class IdealBoltTests
         f.txtValoreForzaAssialeEsterna.Text = "10000"
         Assert.Empty(Messages(Sub() Click(f.Button2)))
         Assert.Equal({"M8", "M6", "M5"}, Sizes())
+        ' 15682 N needs 36,30 mm2 in 8.8: M8's 36,6 mm2 is enough.
+        f.txtValoreForzaAssialeEsterna.Text = "15682"
+        Click(f.Button2)
+        Assert.Equal("M8", Sizes()(0))
+        ' The loads keep their decimals: 15809,97 N needs 36,60 mm2 (rounded), which M8 does not exceed.
+        f.txtValoreForzaAssialeEsterna.Text = "15807,99"
+        f.txtPrecaricoPerMotiviFunzionali.Text = "0,99"
+        f.txtValorePrecaricoAntiSlittamento.Text = "0,99"
+        Click(f.Button2)
+        Assert.Equal("M10", Sizes()(0))
         ' 100000 N: 10.9 needs over 164,6 mm2, which M18 (192, marked '*') has; M20 follows.
         f.txtValoreForzaAssialeEsterna.Text = "60000"
         f.txtPrecaricoPerMotiviFunzionali.Text = "30000"

@@ -12,8 +12,8 @@ Public Class ResultsTests
     ' Bolt: shank (lv = 80 − 46) and thread (lc = 40 − lv, area π·d2²/4) in series: Ad2·A0·E / (Ad2·lv + A0·lc).
     Private Shared ReadOnly Ad2 As Double = Math.PI * 18.376 * 18.376 / 4
     Private Shared ReadOnly Kb As Double = Math.Round(Ad2 * 314.16 * 210000 / (Ad2 * 34 + 314.16 * 6))
-    ' Plate: E·(π·40²/4 − shank area) / 20, the shank area read by Val("314,16") = 314; two plates in series.
-    Private Shared ReadOnly Kp As Double = Math.Round(210000 * (Math.PI * 40 * 40 / 4 - 314) / 20)
+    ' Plate: E·(π·40²/4 − shank area) / 20; two plates in series.
+    Private Shared ReadOnly Kp As Double = Math.Round(210000 * (Math.PI * 40 * 40 / 4 - 314.16) / 20)
     Private Shared ReadOnly Kj As Double = Math.Round(1 / (2 / Kp))
     ' Relaxation with the default class (RadioButton7) and 2 plates: Y1 + Y2 + 2·Y3.
     Private Const Relax7 As Double = 0.003 + 0.0025 + 2 * 0.0015
@@ -188,6 +188,9 @@ Public Class ResultsTests
         ' A third plate counts as a third interface: n = 3.
         f.DataGridView1.Rows(2).SetValues("Plate 3", "40", "20", "210000", "470", "22")
         Assert.Equal(0.003 + 0.0065 + 3 * 0.0035, CDbl(Results().txtRilassamentoBullone.Text), 0.000000001)
+        ' A fourth section, 15,5 mm thick, adds its thickness to the clamped length.
+        f.DataGridView1.Rows(3).SetValues("Washer", "40", "15,5", "210000", "470", "22")
+        Assert.Equal(75.5, CDbl(Results().txtSpessoreTotaleGiunto.Text))
     End Sub
 
     <Fact>
