@@ -6,7 +6,10 @@ if ! command -v mono >/dev/null || ! command -v xvfb-run >/dev/null || ! command
   apt-get update
   DEBIAN_FRONTEND=noninteractive apt-get install -y mono-devel xvfb xauth cups printer-driver-cups-pdf poppler-utils
 fi
-pgrep -x cupsd >/dev/null || cupsd
+# A print server of this run's own (one left from an earlier run may be ending): stop it, start afresh, wait for it.
+pkill -x cupsd && while pgrep -x cupsd >/dev/null; do sleep 0.5; done
+cupsd
+for i in $(seq 60); do lpstat -r | grep -q "is running" && break; sleep 0.5; done
 lpstat -p PDF >/dev/null 2>&1 || { lpadmin -p PDF -v cups-pdf:/ -E -P /usr/share/ppd/cups-pdf/CUPS-PDF_opt.ppd && lpadmin -d PDF; }
 dotnet build Tests.vbproj
 cd bin/Debug/net48
