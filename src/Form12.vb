@@ -97,6 +97,9 @@ Public Class Form12
         txtCoefficienteAttritoTestaMedio.Text = (max + min) / 2
 
         txtCoefficienteAttritoTestaMin.Text = Val(min)
+        ' The mean's handler has copied the mean; a checked maximum or minimum takes its place.
+        RadioButton1_CheckedChanged(RadioButton1, e)
+        RadioButton3_CheckedChanged(RadioButton3, e)
 
     End Sub
 
@@ -165,6 +168,8 @@ Public Class Form12
         txtCoefficienteAttritoFilettoMedio.Text = (max + min) / 2
 
         txtCoefficienteAttritoFilettoMin.Text = Val(min)
+        RadioButton4_CheckedChanged(RadioButton4, e)
+        RadioButton6_CheckedChanged(RadioButton6, e)
 
     End Sub
 
@@ -203,8 +208,8 @@ Public Class Form12
     End Sub
 
     ''' <summary>
-    ''' Any change to the mean copies it into the chosen coefficient, whatever radio button is
-    ''' checked.
+    ''' Any change to the mean copies it into the chosen coefficient; the list handlers then put
+    ''' back a checked maximum or minimum.
     ''' </summary>
     Private Sub TextBox2_TextChanged(sender As Object, e As EventArgs) Handles txtCoefficienteAttritoTestaMedio.TextChanged
         txtCoefficienteAttritoSottoTesta.Text = txtCoefficienteAttritoTestaMedio.Text

@@ -10,8 +10,8 @@ Public Class Form13
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
-        ' Any runtime error jumps to L3, which reports only a type mismatch (13). A missing table
-        ' file or a short row ends the calculation with no message.
+        ' Any runtime error jumps to L3: a type mismatch (13) gets its own message, any other
+        ' error, such as a missing table file or a short row, its description.
         On Error GoTo L3
 
         Dim sLinedb As String
@@ -65,10 +65,11 @@ Public Class Form13
         E2bul = Math.Sqrt(k * 4 / 3.141592653589793)
 
 
-        ' This path is relative to the current directory, which can differ from the program
+        ' This path is relative to the current directory, which the start sets to the program
         ' folder.
         StrDB3 = My.Computer.FileSystem.CurrentDirectory & "\database\virgola\Iso-724.txt"
 
+        txtBulloneSuggeritoPerClasse8.Text = ""
         Using db1Stream As New System.IO.StreamReader(StrDB3)
 
             ' The first line of the table is a header and is skipped.
@@ -82,7 +83,7 @@ Public Class Form13
                 as_p = Val(Replace(sLinedb.Substring(79, 10), Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, "."))
 
                 ' Rows must be in ascending area order, so the first area strictly above k is the
-                ' smallest fitting size. If no row qualifies, the box keeps its earlier text.
+                ' smallest fitting size. If no row qualifies, the box stays empty.
                 If as_p > k Then
                     StrDB1 = sLinedb.Substring(0, 10)
 
@@ -111,6 +112,7 @@ Public Class Form13
 
         ' StrDB3 still holds the table path here. It is overwritten with a size only inside the
         ' last loop.
+        txtBulloneSuggeritoPerClasse10.Text = ""
         Using db2Stream As New System.IO.StreamReader(StrDB3)
 
             sLinedb = db2Stream.ReadLine()
@@ -146,6 +148,7 @@ Public Class Form13
 
         StrDB1 = My.Computer.FileSystem.CurrentDirectory & "\database\virgola\Iso-724.txt"
 
+        txtBulloneSuggeritoPerClasse12.Text = ""
         Using db3Stream As New System.IO.StreamReader(StrDB3)
 
             sLinedb = db3Stream.ReadLine()
@@ -175,6 +178,8 @@ Public Class Form13
 L3:
         If Err.Number = 13 Then
             MsgBox("You've entered invalid characters")
+        ElseIf Err.Number <> 0 Then
+            MsgBox(Err.Description)
         End If
     End Sub
 

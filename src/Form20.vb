@@ -303,15 +303,15 @@ Partial Public Class Form20
             DataGridView4.Rows(0).Cells(4).Value = Math.Round(1.5 * (forz / rng54), 2)
         End If
 
-        ' A cell below RM_min turns light green and a cell above it turns tomato. A cell equal to
-        ' RM_min keeps its previous colour.
+        ' A cell below RM_min turns light green, a cell equal to it yellow and a cell above it
+        ' tomato.
         For a As Int32 = 0 To 4
             ' A grade the table does not give shows "-" and gets no colour: comparing "-" with
             ' RM_min would raise error 13.
             If CStr(DataGridView1.Rows(0).Cells(a).Value) = "-" Then Continue For
             If (DataGridView1.Rows(0).Cells(a).Value) < RM_min Then
                 DataGridView1.Rows(0).Cells(a).Style.BackColor = Color.LightGreen
-            ElseIf (DataGridView1.Rows(0).Cells(a).Value) < RM_min And (DataGridView1.Rows(0).Cells(a).Value) > RM_min Then
+            ElseIf (DataGridView1.Rows(0).Cells(a).Value) = RM_min Then
                 DataGridView1.Rows(0).Cells(a).Style.BackColor = Color.Yellow
             ElseIf (DataGridView1.Rows(0).Cells(a).Value) > RM_min Then
                 DataGridView1.Rows(0).Cells(a).Style.BackColor = Color.Tomato
@@ -322,7 +322,7 @@ Partial Public Class Form20
             If CStr(DataGridView2.Rows(0).Cells(a).Value) = "-" Then Continue For
             If (DataGridView2.Rows(0).Cells(a).Value) < RM_min Then
                 DataGridView2.Rows(0).Cells(a).Style.BackColor = Color.LightGreen
-            ElseIf (DataGridView2.Rows(0).Cells(a).Value) < RM_min And (DataGridView2.Rows(0).Cells(a).Value) > RM_min Then
+            ElseIf (DataGridView2.Rows(0).Cells(a).Value) = RM_min Then
                 DataGridView2.Rows(0).Cells(a).Style.BackColor = Color.Yellow
             ElseIf (DataGridView2.Rows(0).Cells(a).Value) > RM_min Then
                 DataGridView2.Rows(0).Cells(a).Style.BackColor = Color.Tomato
@@ -333,7 +333,7 @@ Partial Public Class Form20
             If CStr(DataGridView3.Rows(0).Cells(a).Value) = "-" Then Continue For
             If (DataGridView3.Rows(0).Cells(a).Value) < RM_min Then
                 DataGridView3.Rows(0).Cells(a).Style.BackColor = Color.LightGreen
-            ElseIf (DataGridView3.Rows(0).Cells(a).Value) < RM_min And (DataGridView3.Rows(0).Cells(a).Value) > RM_min Then
+            ElseIf (DataGridView3.Rows(0).Cells(a).Value) = RM_min Then
                 DataGridView3.Rows(0).Cells(a).Style.BackColor = Color.Yellow
             ElseIf (DataGridView3.Rows(0).Cells(a).Value) > RM_min Then
                 DataGridView3.Rows(0).Cells(a).Style.BackColor = Color.Tomato
@@ -344,7 +344,7 @@ Partial Public Class Form20
             If CStr(DataGridView4.Rows(0).Cells(a).Value) = "-" Then Continue For
             If (DataGridView4.Rows(0).Cells(a).Value) < RM_min Then
                 DataGridView4.Rows(0).Cells(a).Style.BackColor = Color.LightGreen
-            ElseIf (DataGridView4.Rows(0).Cells(a).Value) < RM_min And (DataGridView4.Rows(0).Cells(a).Value) > RM_min Then
+            ElseIf (DataGridView4.Rows(0).Cells(a).Value) = RM_min Then
                 DataGridView4.Rows(0).Cells(a).Style.BackColor = Color.Yellow
             ElseIf (DataGridView4.Rows(0).Cells(a).Value) > RM_min Then
                 DataGridView4.Rows(0).Cells(a).Style.BackColor = Color.Tomato
@@ -420,7 +420,7 @@ err1:
         I = 1
 
         ListBox1.Items.Clear()
-        ' The path is relative to the current directory, not to the folder of the executable.
+        ' The path is relative to the current directory, which the start sets to the program folder.
         Dim fname As String = My.Computer.FileSystem.CurrentDirectory & "\database\virgola\tabella-tolleranze-filetto.txt"
         Using objReader As New StreamReader(fname)
             ' This first read consumes the header line, which is never numbered or listed. On an

@@ -64,6 +64,10 @@ Public Class IdealBoltTests
         f.txtValorePrecaricoAntiSlittamento.Text = "10000"
         Click(f.Button2)
         Assert.Equal({"M20", "M20", "M16"}, Sizes())
+        ' 1000000 N needs more than M36's 817 mm2 in every class: no size, not the last one.
+        f.txtValoreForzaAssialeEsterna.Text = "960000"
+        Click(f.Button2)
+        Assert.Equal({"", "", ""}, Sizes())
     End Sub
 
     <Fact>
@@ -80,5 +84,15 @@ Public Class IdealBoltTests
         f.txtValorePrecaricoAntiSlittamento.Text = "abc"
         Assert.Equal({"You've entered invalid characters"}, Messages(Sub() Click(f.Button2)))
         Assert.Equal("", f.txtBulloneSuggeritoPerClasse8.Text)
+
+        ' Without the size table the calculation says why it stopped.
+        f.txtValorePrecaricoAntiSlittamento.Text = "0"
+        Dim folder = Environment.CurrentDirectory
+        Environment.CurrentDirectory = IO.Path.GetTempPath()
+        Try
+            Assert.Contains("Iso-724.txt", Assert.Single(Messages(Sub() Click(f.Button2))))
+        Finally
+            Environment.CurrentDirectory = folder
+        End Try
     End Sub
 End Class

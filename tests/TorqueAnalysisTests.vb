@@ -50,6 +50,12 @@ Public Class TorqueAnalysisTests
         db.RadioButton3.Checked = True
         db.ListBox2.SelectedIndex = 0 ' steel / steel, bright, dry: 0,18 - 0,12
         db.RadioButton4.Checked = True
+        ' Another pair keeps the checked option: its minimum under the head, its maximum in the threads.
+        db.ListBox1.SelectedIndex = 3 ' phosphated and oiled: 0,16 - 0,12
+        db.ListBox2.SelectedIndex = 4 ' zinc-plated, dry: 0,20 - 0,12
+        Assert.Equal({"0,12", "0,2"}, {db.txtCoefficienteAttritoSottoTesta.Text, db.txtCoefficienteAttritoFiletto.Text})
+        db.ListBox1.SelectedIndex = 2
+        db.ListBox2.SelectedIndex = 0
         Click(db.Button1)
         Assert.False(db.Visible)
         Assert.Equal("0,1", f.txtCoefficienteAttritoSottoTesta.Text)
