@@ -237,6 +237,8 @@ Partial Public Class Form2
         saveFileDialog.Filter = "Text Files (*.txt)|*.txt|All Files (*.*)|*.*"
         ' Imposta il titolo della finestra di dialogo
         saveFileDialog.Title = "Salva File di Testo"
+        ' Restore the current directory after the dialog is closed
+        saveFileDialog.RestoreDirectory = True
         ' Mostra la finestra di dialogo e controlla se l'utente ha premuto OK
         If saveFileDialog.ShowDialog() = DialogResult.OK Then
             Dim filePath As String = saveFileDialog.FileName

@@ -162,7 +162,7 @@ Err_Handler:
 
                 record1 = sr.ReadLine()
                 If i = lindex Then
-                    tighteningfactor = CDbl(record1.Substring(139, 5))
+                    tighteningfactor = Val(Replace(record1.Substring(139, 5), ",", "."))
 
                 End If
 
@@ -320,6 +320,8 @@ Err_Handler:
         If Err.Number = 13 Then
 
             MsgBox("You've entered invalid characters")
+        ElseIf Err.Number <> 0 Then
+            MsgBox(Err.Description)
         End If
 
 
@@ -341,14 +343,14 @@ Err_Handler:
     Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton2.CheckedChanged
         If RadioButton2.Checked = True Then
             txtDiametroEsterno.Text = Val(Replace(txtDiametroBullone.Text, Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, ".")) * 1.5
-            txtAreaContattoSottoTesta.Text = (txtDiametroBullone.Text / 2) * 1.5 * ((txtDiametroBullone.Text / 2) * 1.5) * 3.14 - (txtDiametroBullone.Text / 2) * ((txtDiametroBullone.Text / 2)) * 3.14
+            txtAreaContattoSottoTesta.Text = (Val(Replace(txtDiametroBullone.Text, Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, ".")) / 2) * 1.5 * ((Val(Replace(txtDiametroBullone.Text, Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, ".")) / 2) * 1.5) * 3.14 - (Val(Replace(txtDiametroBullone.Text, Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, ".")) / 2) * ((Val(Replace(txtDiametroBullone.Text, Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, ".")) / 2)) * 3.14
         End If
     End Sub
 
     Private Sub RadioButton3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton3.CheckedChanged
         If RadioButton3.Checked = True Then
             txtDiametroEsterno.Text = Val(Replace(txtDiametroBullone.Text, Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, ".")) * 1.87
-            txtAreaContattoSottoTesta.Text = (txtDiametroBullone.Text / 2) * 1.87 * ((txtDiametroBullone.Text / 2) * 1.87) * 3.14 - (txtDiametroBullone.Text / 2) * ((txtDiametroBullone.Text / 2)) * 3.14
+            txtAreaContattoSottoTesta.Text = (Val(Replace(txtDiametroBullone.Text, Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, ".")) / 2) * 1.87 * ((Val(Replace(txtDiametroBullone.Text, Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, ".")) / 2) * 1.87) * 3.14 - (Val(Replace(txtDiametroBullone.Text, Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, ".")) / 2) * ((Val(Replace(txtDiametroBullone.Text, Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, ".")) / 2)) * 3.14
         End If
     End Sub
 

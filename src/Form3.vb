@@ -32,9 +32,8 @@ Public Class Form3
                 ' the list.
                 Dim lines() = System.IO.File.ReadAllLines(filePath)
                 For Each line As String In lines
-                    ' The first line starting with the ID wins, including the header. An ID that
-                    ' prefixes an earlier row's ID, such as M1 before M10, picks that earlier row.
-                    If line.StartsWith(selectedItem) Then
+                    ' The first line whose first token, as LoadListBox lists it, is the ID wins.
+                    If line.Split(New Char() {" "c, ControlChars.Tab}, StringSplitOptions.RemoveEmptyEntries).FirstOrDefault() = selectedItem Then
                         ExtractData(line, currentFileType)
                         Exit For
                     End If

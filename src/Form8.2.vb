@@ -2,8 +2,8 @@ Partial Public Class Form8
     Inherits System.Windows.Forms.Form
 
     Private Sub Form8_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Any run-time error from here on skips the rest of the method and closes the form. Only a
-        ' type-mismatch error (13) shows a message first.
+        ' Any run-time error from here on skips the rest of the method, shows a message and closes
+        ' the form.
         On Error GoTo Err
 
 
@@ -513,13 +513,13 @@ Partial Public Class Form8
                 DataGridView1.Rows.Item(5).Cells(2).Value = 0
                 DataGridView1.Rows.Item(5).Cells(3).Value = 0
             ElseIf A16 < A17 Then
-                DataGridView1.Rows.Item(5).Cells(3).Value = Math.Round(CDbl(txtPrecaricoMaxNelBullone.Text) / A15, 2)
-
-                DataGridView1.Rows.Item(6).Cells(2).Value = DataGridView1.Rows.Item(4).Cells(3).Value
-            ElseIf A16 >= A17 And A17 > 0 Then
                 DataGridView1.Rows.Item(5).Cells(3).Value = Math.Round(CDbl(txtPrecaricoMaxNelBullone.Text) / A16, 2)
 
-                DataGridView1.Rows.Item(6).Cells(2).Value = DataGridView1.Rows.Item(4).Cells(3).Value
+                DataGridView1.Rows.Item(6).Cells(2).Value = DataGridView1.Rows.Item(5).Cells(3).Value
+            ElseIf A16 >= A17 And A17 > 0 Then
+                DataGridView1.Rows.Item(5).Cells(3).Value = Math.Round(CDbl(txtPrecaricoMaxNelBullone.Text) / A17, 2)
+
+                DataGridView1.Rows.Item(6).Cells(2).Value = DataGridView1.Rows.Item(5).Cells(3).Value
             ElseIf A17 = 0 And Form2.RadioButton6.Checked = True Then
                 DataGridView1.Rows.Item(5).Cells(3).Value = Math.Round(CDbl(txtPrecaricoMaxNelBullone.Text) / Aa2, 2)
 
@@ -606,7 +606,7 @@ Partial Public Class Form8
         txtDeltaLSezioni.Text = Math.Round(CDbl(txtPrecaricoSuggeritoStragegia1.Text) / CDbl(txtRigidezzaSezioni.Text), 4)
         Dim DlB As Double = Math.Round(CDbl(txtPrecaricoSuggeritoStragegia1.Text) / CDbl(txtRigidezzaBullone.Text), 4)
         Dim DlS As Double = CDbl(txtDeltaLSezioni.Text)
-        txtDeltaLBullone.Text = DlB - DlS
+        txtDeltaLBullone.Text = DlB
         TextBox61.Text = txtPrecaricoSuggeritoStragegia1.Text
 
         ' alpha0 is the bolt's share of the total elongation. Example: 0.0804 / 0.0866 = 0.928,
@@ -695,8 +695,9 @@ Partial Public Class Form8
         Dim alpha1 As Double = Math.Round(DlB / (DlB + DlR), 2)
         txtFattoreCompensazionePercento.Text = Math.Round((1 - alpha1) * 100, 3)
         txtPrecaricoSuggeritoStragegia2.Text = Math.Round(CDbl(txtPrecaricoSuggeritoStragegia1.Text) / alpha1, 2)
-        ' This reads back the strategy 1 torque text written above, so that line must run first.
-        txtCoppiaSerraggioStrategia2.Text = Math.Round(CDbl(txtCoppiaSerraggioStrategia1.Text) / alpha1 + CDbl(Form2.txtCoppiaPrevalicazione.Text), 2)
+        ' The strategy 1 torque without its prevailing torque is scaled; the prevailing torque is
+        ' added once.
+        txtCoppiaSerraggioStrategia2.Text = Math.Round(C0 / alpha1 + CDbl(Form2.txtCoppiaPrevalicazione.Text), 2)
         txtAngoloApplicareStrategia2.Text = 0
 
 
@@ -1040,10 +1041,12 @@ Partial Public Class Form8
 
         Exit Sub
 Err:
-        ' Error 13 is a type mismatch, for example CDbl on non-numeric text. After the message, or
-        ' at once for any other error, the form closes.
+        ' Error 13 is a type mismatch, for example CDbl on non-numeric text. Any other error shows
+        ' its description. After the message the form closes.
         If Err.Number = 13 Then
             MsgBox("You've entered invalid characters")
+        Else
+            MsgBox(Err.Description)
         End If
         Me.Close()
 

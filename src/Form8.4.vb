@@ -85,6 +85,7 @@ Partial Public Class Form8
             ' Read and populate the textboxes from the selected file
             PopulateTextBoxesFromFile1(selectedFilePath)
         End If
+        openFileDialog.Dispose()
     End Sub
 
     Private Sub PopulateTextBoxesFromFile1(filePath As String)
@@ -128,6 +129,7 @@ Partial Public Class Form8
             ' Read and populate the textboxes from the selected file
             PopulateTextBoxesFromFile2(selectedFilePath)
         End If
+        openFileDialog.Dispose()
 
     End Sub
 
@@ -169,6 +171,7 @@ Partial Public Class Form8
             ' Read and populate the textboxes from the selected file
             PopulateTextBoxesFromFile3(selectedFilePath)
         End If
+        openFileDialog.Dispose()
 
     End Sub
 
@@ -209,6 +212,7 @@ Partial Public Class Form8
             ' Read and populate the textboxes from the selected file
             PopulateTextBoxesFromFile4(selectedFilePath)
         End If
+        openFileDialog.Dispose()
 
     End Sub
 
@@ -249,6 +253,7 @@ Partial Public Class Form8
             ' Read and populate the textboxes from the selected file
             PopulateTextBoxesFromFile5(selectedFilePath)
         End If
+        openFileDialog.Dispose()
 
     End Sub
 
@@ -289,6 +294,7 @@ Partial Public Class Form8
             ' Read and populate the textboxes from the selected file
             PopulateTextBoxesFromFile6(selectedFilePath)
         End If
+        openFileDialog.Dispose()
 
     End Sub
 
@@ -440,6 +446,7 @@ Partial Public Class Form8
     Private Sub btnCaptureAndPrintPanel14_Click(sender As Object, e As EventArgs) Handles btnCaptureAndPrintPanel14.Click
         ' The panel is captured once, here. Preview and printing both use this bitmap, so later
         ' changes to Panel14 appear only after the button is pressed again.
+        If controlImagePanel14 IsNot Nothing Then controlImagePanel14.Dispose()
         controlImagePanel14 = CaptureControlAsImage(Panel14)
         PrintPreviewDialog2.Document = PrintDocPanel14
         PrintPreviewDialog2.WindowState = FormWindowState.Maximized
@@ -507,8 +514,8 @@ Partial Public Class Form8
     End Sub
 
     ''' <summary>
-    ''' Builds the whole report as one string on every call, then draws it row by row, starting at
-    ''' the top margin.
+    ''' Builds the whole report as one string on every call, then draws the rows of the current
+    ''' page, starting at the top margin.
     ''' </summary>
     Private Sub PrintDocument1_PrintPage(sender As Object, e As Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
 
@@ -608,6 +615,9 @@ Partial Public Class Form8
 
         ' Calculate the height of a single line
         Dim vertSpacing As Single = printFont.GetHeight(e.Graphics)
+        ' Rows are counted over the whole report; this page draws those that fall on it.
+        Dim rowsPerPage As Integer = Int(e.MarginBounds.Height / vertSpacing)
+        Dim row As Integer = 0
 
         ' Draw each line on the page
         For Each currentLine As String In lines
@@ -628,25 +638,30 @@ Partial Public Class Form8
                 End While
 
                 ' Draw the substring on the page
-                e.Graphics.DrawString(substring, printFont, printBrush, leftMargin, topMargin)
+                If row >= (currentPage - 1) * rowsPerPage AndAlso row < currentPage * rowsPerPage Then
+                    e.Graphics.DrawString(substring, printFont, printBrush, leftMargin, topMargin)
 
-                ' Update the y-coordinate for the next line
-                topMargin += vertSpacing
-                stringPosition += substringLength
-
-                ' Check if we need to print another page
-                If currentPage < totalPages Then
-                    currentPage += 1
-                    e.HasMorePages = True
-                Else
-                    e.HasMorePages = False
-                    currentPage = 1 ' Reset the currentPage variable
+                    ' Update the y-coordinate for the next line
+                    topMargin += vertSpacing
                 End If
+                row += 1
+                stringPosition += substringLength
             End While
         Next
 
-        ' Set HasMorePages to false to indicate that printing is finished
+        ' Printing is finished unless rows remain for another page, below
         e.HasMorePages = False
+        printFont.Dispose()
+
+        ' Check if we need to print another page
+        totalPages = Math.Ceiling(row / rowsPerPage)
+        If currentPage < totalPages Then
+            currentPage += 1
+            e.HasMorePages = True
+        Else
+            e.HasMorePages = False
+            currentPage = 1 ' Reset the currentPage variable
+        End If
 
     End Sub
 

@@ -232,6 +232,13 @@ Public Class AnalysesTests
         Assert.Contains("Bolt diameter: 20 mm", text)
         Assert.Contains("Max fastener force: " & f.txtPrecaricoMaxNelBullone.Text & " N", text)
         Assert.Contains("Torque value STRATEGY 1: " & f.txtCoppiaSerraggioStrategia1.Text & " N.m", text)
+
+        ' A report taller than the page goes on over a second one, down to its last heading.
+        f.TextBox55.Text = String.Concat(Enumerable.Repeat("Bracket A7 ", 200))
+        Dim count = 0
+        pdf = Printed(Sub() Click(f.Button1), Sub(preview) count = Pages(preview).Length)
+        Assert.Equal(2, count)
+        Assert.Contains("- THERMAL EXPANSION ANALYSIS -", PdfText(pdf))
     End Sub
 
     <Fact>

@@ -15,6 +15,15 @@ Public Class BoltedJointTests
                      Enumerable.Range(0, 5).Select(Function(r) CStr(f.DataGridView1.Rows(r).Cells(0).Value)))
         Pick(f.ListBox1, "Angle-controlled")
         Assert.Equal("1,25", f.txtTighteningFactor.Text)
+        ' The table's ',' decimals hold where the culture's separator is '.'.
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = Globalization.CultureInfo.GetCultureInfo("en-US")
+        Try
+            Pick(f.ListBox1, "Torque wrench or precision nut runner")
+            Assert.Equal(1.6, CDbl(f.txtTighteningFactor.Text))
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
     End Sub
 
     <Fact>
@@ -67,6 +76,11 @@ Public Class BoltedJointTests
         hexagon()
         f.txtDiametroBullone.Text = ""
         Assert.Equal({"0", "0"}, {f.txtDiametroEsterno.Text, f.txtAreaContattoSottoTesta.Text})
+        ' Each head type takes an empty diameter as 0, as the hexagon does.
+        For Each head In {f.RadioButton2, f.RadioButton3}
+            head.Checked = True
+            Assert.Equal({"0", "0"}, {f.txtDiametroEsterno.Text, f.txtAreaContattoSottoTesta.Text})
+        Next
     End Sub
 
     <Fact>

@@ -74,11 +74,11 @@ Public Class ResultsTests
         Assert.Equal(0.0, CDbl(r.txtRigidezzaSez3.Text))
         Assert.Equal(Kj, CDbl(r.txtRigidezzaSezioni.Text))
 
-        ' Compression and elongation = strategy 1 preload / stiffness (4 places); "bolt elongation" is their difference.
+        ' Compression and elongation = strategy 1 preload / stiffness (4 places).
         Dim dlS = Math.Round(s1 / Kj, 4), dlB = Math.Round(s1 / Kb, 4)
         Assert.Equal(dlS, CDbl(r.txtDeltaLSezioni.Text))
         Assert.Equal(dlB, CDbl(r.txtAllungamentoTotaleBullone.Text))
-        Assert.Equal(dlB - dlS, CDbl(r.txtDeltaLBullone.Text), 0.000000001)
+        Assert.Equal(dlB, CDbl(r.txtDeltaLBullone.Text))
         ' Strategy 1: alpha0 = bolt's share of the elongation; torque C1, its preload s1·alpha0, torque C1 / alpha0.
         Dim a0 = Math.Round(dlB / (dlB + dlS), 3)
         Assert.Equal((1 - a0) * 100, CDbl(r.txtFattoreCompensazione.Text), 0.000000001)
@@ -115,6 +115,12 @@ Public Class ResultsTests
         Assert.Equal(CInt(280 * (1 - a0) + 20), r.LineShape30.Y1)
         ' Tapped hole (RadioButton5): a 500 px block under the two 60 px plates (60 px per d: 60·20/20).
         Assert.Equal({150, 500, 90 + 60 + 60}, {r.RectangleShape23.Left, r.RectangleShape23.Width, r.RectangleShape23.Top})
+
+        ' A prevailing torque of 5 N.m is added once to each strategy's torque.
+        Forms.Form2.txtCoppiaPrevalicazione.Text = "5"
+        r = Results()
+        Assert.Equal(c0 + 5, CDbl(r.txtCoppiaSerraggioStrategia1.Text), 6)
+        Assert.Equal(Math.Round(c0 / a1 + 5, 2), CDbl(r.txtCoppiaSerraggioStrategia2.Text), 6)
     End Sub
 
     <Fact>
@@ -170,6 +176,14 @@ Public Class ResultsTests
         r = Results()
         Assert.Equal(Math.Round(300 / face, 2), CDbl(r.DataGridView1(4, 0).Value))
         Verdict(r.TextBox53, False)
+        ' Seven sections: the sixth (π·41²/4 − shank 314,16 = 1006) bears on a wider seventh (1649), so the
+        ' interface between them, face B of row 6, takes the sixth's area.
+        For row = 2 To 5
+            f.DataGridView1.Rows(row).SetValues("Plate " & (row + 1), If(row = 5, "41", "40"), "2", "210000", "470", "22")
+        Next
+        f.DataGridView1.Rows.Add("Plate 7", "50", "2", "210000", "470", "22")
+        r = Results()
+        Assert.Equal(Math.Round(Max / 1006, 2), CDbl(r.DataGridView1(3, 5).Value))
     End Sub
 
     <Fact>
