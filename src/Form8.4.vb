@@ -649,8 +649,6 @@ Partial Public Class Form8
             End While
         Next
 
-        ' Printing is finished unless rows remain for another page, below
-        e.HasMorePages = False
         printFont.Dispose()
 
         ' Check if we need to print another page
