@@ -11,7 +11,7 @@ Public Class Form28
         ' results lines below are not padded.
         ArrayProject.Add("PROJECT NAME:                                    " & TxtProgetto.Text)
 
-        'Task 2 - Primo blocco dati progettuali
+        'Primo blocco dati progettuali
         ArrayProject.Add("Bolt diameter (mm):                              " & Form8.txtDiametroBullone.Text)
         ' Values are copied as the text currently shown on the Form8 and Form2 default instances.
         ' Nothing is recalculated here, so those screens must already hold results.
@@ -22,7 +22,7 @@ Public Class Form28
         ArrayProject.Add("Target stress value(N/mm2):                      " & Form8.txtStressAmmissibile.Text)
         ArrayProject.Add("Bolt lenght (mm):                                " & Form2.txtLunghezzaBullone.Text)
 
-        'Task 3 - Forze
+        'Forze
         ArrayProject.Add("")
         ArrayProject.Add("-- BOLTED JOINT FORCES ANALYSIS --")
         ArrayProject.Add("Tightening factor:                               " & Form8.txtTighteningFactor.Text)
@@ -35,7 +35,7 @@ Public Class Form28
         ArrayProject.Add("Factor of safety:                                " & Form8.txtFattoreSicurezza.Text)
         ArrayProject.Add("Forces analysis results: " & Form8.TextBox25.Text)
 
-        'Task 4 -Forze superficiali
+        'Forze superficiali
         ArrayProject.Add("")
         ArrayProject.Add("-- SURFACE PRESSURE ANALYSIS --")
 
@@ -47,7 +47,7 @@ Public Class Form28
         ArrayProject.Add("Factor of safety surface 4:                      " & Form8.DataGridView1.Rows(3).Cells(4).Value)
         ArrayProject.Add("Surface pressure analysis results: " & Form8.TextBox53.Text)
 
-        'Task 5 - Rigidezza giunto e precarico
+        'Rigidezza giunto e precarico
         ArrayProject.Add("")
         ArrayProject.Add("-- STIFFNESS AND ELONGATION/COMPRESSION ANALYSIS --")
         ArrayProject.Add("Clamped parts lenght (mm):                       " & Form8.txtSpessoreTotaleGiunto.Text)
@@ -60,7 +60,7 @@ Public Class Form28
         ArrayProject.Add("Suggested preload STRATEGY 1 (N):                " & Form8.txtPrecaricoSuggeritoStragegia1.Text)
         ArrayProject.Add("Torque value STRATEGY 1 (N.m):                   " & Form8.txtCoppiaSerraggioStrategia1.Text)
 
-        'Task 6 - Calcoli relativi alla strategia 2
+        'Calcoli relativi alla strategia 2
         ArrayProject.Add("")
         ArrayProject.Add("- ASSEMBLY VALUES - STRATEGY 2 (A second tightening is NOT required)")
         ArrayProject.Add("Bolt relaxation after the assembly (mm):         " & Form8.txtRilassamentoBullone.Text)
@@ -73,7 +73,7 @@ Public Class Form28
         ' exactly as typed. The reports folder must already exist, or WriteAllText throws.
         Dim FileToOpen As String = My.Computer.FileSystem.CurrentDirectory & "\reports\" & TxtProgetto.Text & ".txt"    'Assegno ad una variabile il percorso e il file txt
 
-        'task 7 - Se il file esiste apro il file
+        'Se il file esiste apro il file
         If My.Computer.FileSystem.FileExists(FileToOpen) Then     'Se il file è già esistente...
             ' Answering No leaves the existing file unchanged and keeps this form open.
             If MsgBox("The file already exists, do you want to replace it?", MsgBoxStyle.YesNo) = MsgBoxResult.No Then     'Apro una finestra di dialogue chiedendo la sostituzione
@@ -102,7 +102,7 @@ Public Class Form28
         End If
 
 
-        'Task 7 - Se il file NON esiste lo creo e apro
+        'Se il file NON esiste lo creo e apro
         If Not My.Computer.FileSystem.FileExists(FileToOpen) Then        'Il file lo creo appoggiandomi al metodo che gestisce il lavoro di scrittura
             ' This is reached when no file of that name existed, so appending starts from an empty
             ' file.
