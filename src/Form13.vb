@@ -62,7 +62,7 @@ Public Class Form13
         ' Required stress area, for example 10000 / 432 = 23.148, rounded to 23.15.
         k = Math.Round(F0bul / Sigma_p_min_8_8, 2)
 
-        E2bul = Math.Sqrt(k * 4 / 3.141592653589793)
+        E2bul = Math.Sqrt(k * 4 / Math.PI)
 
 
         ' This path is relative to the current directory, which the start sets to the program
@@ -105,7 +105,7 @@ Public Class Form13
 
         k = Math.Round(F0bul / Sigma_p_min_10_9, 2)
 
-        E4bul = Math.Sqrt(k * 4 / 3.141592653589793)
+        E4bul = Math.Sqrt(k * 4 / Math.PI)
 
 
         StrDB2 = My.Computer.FileSystem.CurrentDirectory & "\database\virgola\Iso-724.txt"
@@ -143,7 +143,7 @@ Public Class Form13
 
         k = Math.Round(F0bul / Sigma_p_min_12_9, 2)
 
-        E3bul = Math.Sqrt(k * 4 / 3.141592653589793)
+        E3bul = Math.Sqrt(k * 4 / Math.PI)
 
 
         StrDB1 = My.Computer.FileSystem.CurrentDirectory & "\database\virgola\Iso-724.txt"

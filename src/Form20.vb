@@ -126,21 +126,21 @@ Partial Public Class Form20
         Cm8e0a = Cm8e6ah + Cm8e6ah + (passo / 2)
         ' The area is π · width · diameter · engaged threads, and the cell shows 1.5 · load / area
         ' rounded to 2 places.
-        rng6 = 3.141592653589793 * Cm8e0a * dia * TextBox24.Text
+        rng6 = Math.PI * Cm8e0a * dia * TextBox24.Text
         DataGridView1.Rows(0).Cells(0).Value = Math.Round(1.5 * (forz / rng6), 2)
 
         span2 = engrtppm + (Hmadrevite + TD2m5) / 1000
         Cm8e5b = dia - span2
         Cm8e6ag = Cm8e5b * 0.5773
         Cm8e0b = Cm8e6ag + Cm8e6ag + (passo / 2)
-        rng12 = 3.141592653589793 * Cm8e0b * dia * TextBox24.Text
+        rng12 = Math.PI * Cm8e0b * dia * TextBox24.Text
         DataGridView1.Rows(0).Cells(1).Value = Math.Round(1.5 * (forz / rng12), 2)
 
         span3 = engrtppm + (Hmadrevite + TD2m6) / 1000
         Cm8e6 = dia - span3
         Cm8e6af = Cm8e6 * 0.5773
         Cm8e1 = Cm8e6af + Cm8e6af + (passo / 2)
-        rng42 = 3.141592653589793 * Cm8e1 * dia * TextBox24.Text
+        rng42 = Math.PI * Cm8e1 * dia * TextBox24.Text
         DataGridView1.Rows(0).Cells(2).Value = Math.Round(1.5 * (forz / rng42), 2)
 
         span4 = engrtppm + (Hmadrevite + TD2m7) / 1000
@@ -152,7 +152,7 @@ Partial Public Class Form20
             Cm8e7 = dia - span4
             Cm8e6a = Cm8e7 * 0.5773
             Cm8e2a = Cm8e6a + Cm8e6a + (passo / 2)
-            rng48 = 3.141592653589793 * Cm8e2a * dia * TextBox24.Text
+            rng48 = Math.PI * Cm8e2a * dia * TextBox24.Text
             DataGridView1.Rows(0).Cells(3).Value = Math.Round(1.5 * (forz / rng48), 2)
         End If
 
@@ -163,7 +163,7 @@ Partial Public Class Form20
             Cm8e7n = dia - span5
             Cm8e6c = Cm8e7n * 0.5773
             Cm8e3 = Cm8e6c + Cm8e6c + (passo / 2)
-            rng54 = 3.141592653589793 * Cm8e3 * dia * TextBox24.Text
+            rng54 = Math.PI * Cm8e3 * dia * TextBox24.Text
             DataGridView1.Rows(0).Cells(4).Value = Math.Round(1.5 * (forz / rng54), 2)
         End If
 
@@ -173,21 +173,21 @@ Partial Public Class Form20
         Cm8e5a = dia - span1
         Cm8e6ah = Cm8e5a * 0.5773
         Cm8e0a = Cm8e6ah + Cm8e6ah + (passo / 2)
-        rng66 = 3.141592653589793 * Cm8e0a * dia * TextBox24.Text
+        rng66 = Math.PI * Cm8e0a * dia * TextBox24.Text
         DataGridView2.Rows(0).Cells(0).Value = Math.Round(1.5 * (forz / rng66), 2)
 
         span2 = engrtppm + (Gmadrevite + TD2m5) / 1000
         Cm8e5b = dia - span2
         Cm8e6ag = Cm8e5b * 0.5773
         Cm8e0b = Cm8e6ag + Cm8e6ag + (passo / 2)
-        rng72 = 3.141592653589793 * Cm8e0b * dia * TextBox24.Text
+        rng72 = Math.PI * Cm8e0b * dia * TextBox24.Text
         DataGridView2.Rows(0).Cells(1).Value = Math.Round(1.5 * (forz / rng72), 2)
 
         span3 = engrtppm + (Gmadrevite + TD2m6) / 1000
         Cm8e6 = dia - span3
         Cm8e6af = Cm8e6 * 0.5773
         Cm8e1 = Cm8e6af + Cm8e6af + (passo / 2)
-        rng78 = 3.141592653589793 * Cm8e1 * dia * TextBox24.Text
+        rng78 = Math.PI * Cm8e1 * dia * TextBox24.Text
         DataGridView2.Rows(0).Cells(2).Value = Math.Round(1.5 * (forz / rng78), 2)
 
         If TD2m7 = 0 Then
@@ -197,7 +197,7 @@ Partial Public Class Form20
             Cm8e7 = dia - span4
             Cm8e6a = Cm8e7 * 0.5773
             Cm8e2a = Cm8e6a + Cm8e6a + (passo / 2)
-            rng84 = 3.141592653589793 * Cm8e2a * dia * TextBox24.Text
+            rng84 = Math.PI * Cm8e2a * dia * TextBox24.Text
             DataGridView2.Rows(0).Cells(3).Value = Math.Round(1.5 * (forz / rng84), 2)
         End If
 
@@ -208,7 +208,7 @@ Partial Public Class Form20
             Cm8e7n = dia - span5
             Cm8e6c = Cm8e7n * 0.5773
             Cm8e3 = Cm8e6c + Cm8e6c + (passo / 2)
-            rng108 = 3.141592653589793 * Cm8e3 * dia * TextBox24.Text
+            rng108 = Math.PI * Cm8e3 * dia * TextBox24.Text
             DataGridView2.Rows(0).Cells(4).Value = Math.Round(1.5 * (forz / rng108), 2)
         End If
 
@@ -219,21 +219,21 @@ Partial Public Class Form20
         Cm8e5a = page - span1
         Cm8e6ah = Cm8e5a * 0.5773
         Cm8e0a = Cm8e6ah + Cm8e6ah + (passo / 2)
-        rng92 = 3.141592653589793 * Cm8e0a * page * TextBox24.Text
+        rng92 = Math.PI * Cm8e0a * page * TextBox24.Text
         DataGridView3.Rows(0).Cells(0).Value = Math.Round(1.5 * (forz / rng92), 2)
 
         span2 = engrtppm + (Hmadrevite + TD2m5) / 1000
         Cm8e5b = page - span2
         Cm8e6ag = Cm8e5b * 0.5773
         Cm8e0b = Cm8e6ag + Cm8e6ag + (passo / 2)
-        rng96 = 3.141592653589793 * Cm8e0b * page * TextBox24.Text
+        rng96 = Math.PI * Cm8e0b * page * TextBox24.Text
         DataGridView3.Rows(0).Cells(1).Value = Math.Round(1.5 * (forz / rng96), 2)
 
         span3 = engrtppm + (Hmadrevite + TD2m6) / 1000
         Cm8e6 = page - span3
         Cm8e6af = Cm8e6 * 0.5773
         Cm8e1 = Cm8e6af + Cm8e6af + (passo / 2)
-        rng102 = 3.141592653589793 * Cm8e1 * page * TextBox24.Text
+        rng102 = Math.PI * Cm8e1 * page * TextBox24.Text
         DataGridView3.Rows(0).Cells(2).Value = Math.Round(1.5 * (forz / rng102), 2)
 
         If TD2m7 = 0 Then
@@ -243,7 +243,7 @@ Partial Public Class Form20
             Cm8e7 = page - span4
             Cm8e6a = Cm8e7 * 0.5773
             Cm8e2a = Cm8e6a + Cm8e6a + (passo / 2)
-            rng114 = 3.141592653589793 * Cm8e2a * page * TextBox24.Text
+            rng114 = Math.PI * Cm8e2a * page * TextBox24.Text
             DataGridView3.Rows(0).Cells(3).Value = Math.Round(1.5 * (forz / rng114), 2)
         End If
 
@@ -254,7 +254,7 @@ Partial Public Class Form20
             Cm8e7n = page - span5
             Cm8e6c = Cm8e7n * 0.5773
             Cm8e3 = Cm8e6c + Cm8e6c + (passo / 2)
-            rng120 = 3.141592653589793 * Cm8e3 * page * TextBox24.Text
+            rng120 = Math.PI * Cm8e3 * page * TextBox24.Text
             DataGridView3.Rows(0).Cells(4).Value = Math.Round(1.5 * (forz / rng120), 2)
         End If
 
@@ -264,21 +264,21 @@ Partial Public Class Form20
         Cm8e0a = Cm8e6ah + Cm8e6ah + (passo / 2)
         ' The rng variables from DataGridView1 are reused here. Their earlier results are already
         ' written to the grid, so overwriting them changes nothing shown.
-        rng6 = 3.141592653589793 * Cm8e0a * page * TextBox24.Text
+        rng6 = Math.PI * Cm8e0a * page * TextBox24.Text
         DataGridView4.Rows(0).Cells(0).Value = Math.Round(1.5 * (forz / rng6), 2)
 
         span2 = engrtppm + (Gmadrevite + TD2m5) / 1000
         Cm8e5b = page - span2
         Cm8e6ag = Cm8e5b * 0.5773
         Cm8e0b = Cm8e6ag + Cm8e6ag + (passo / 2)
-        rng12 = 3.141592653589793 * Cm8e0b * page * TextBox24.Text
+        rng12 = Math.PI * Cm8e0b * page * TextBox24.Text
         DataGridView4.Rows(0).Cells(1).Value = Math.Round(1.5 * (forz / rng12), 2)
 
         span3 = engrtppm + (Gmadrevite + TD2m6) / 1000
         Cm8e6 = page - span3
         Cm8e6af = Cm8e6 * 0.5773
         Cm8e1 = Cm8e6af + Cm8e6af + (passo / 2)
-        rng42 = 3.141592653589793 * Cm8e1 * page * TextBox24.Text
+        rng42 = Math.PI * Cm8e1 * page * TextBox24.Text
         DataGridView4.Rows(0).Cells(2).Value = Math.Round(1.5 * (forz / rng42), 2)
 
         If TD2m7 = 0 Then
@@ -288,7 +288,7 @@ Partial Public Class Form20
             Cm8e7 = page - span4
             Cm8e6a = Cm8e7 * 0.5773
             Cm8e2a = Cm8e6a + Cm8e6a + (passo / 2)
-            rng48 = 3.141592653589793 * Cm8e2a * page * TextBox24.Text
+            rng48 = Math.PI * Cm8e2a * page * TextBox24.Text
             DataGridView4.Rows(0).Cells(3).Value = Math.Round(1.5 * (forz / rng48), 2)
         End If
 
@@ -299,7 +299,7 @@ Partial Public Class Form20
             Cm8e7n = page - span5
             Cm8e6c = Cm8e7n * 0.5773
             Cm8e3 = Cm8e6c + Cm8e6c + (passo / 2)
-            rng54 = 3.141592653589793 * Cm8e3 * page * TextBox24.Text
+            rng54 = Math.PI * Cm8e3 * page * TextBox24.Text
             DataGridView4.Rows(0).Cells(4).Value = Math.Round(1.5 * (forz / rng54), 2)
         End If
 

@@ -135,7 +135,7 @@ Partial Public Class Form8
         Dim L As Double = CDbl(txtSpessoreTotaleGiunto.Text)
 
         ' This is the circle area on the pitch diameter. Example: 9.026 gives 63.99 mm².
-        Dim Area As Double = CDbl(Form2.txtDiametroPrimitivo.Text) * CDbl(Form2.txtDiametroPrimitivo.Text) * 3.141592653589793 / 4
+        Dim Area As Double = CDbl(Form2.txtDiametroPrimitivo.Text) * CDbl(Form2.txtDiametroPrimitivo.Text) * Math.PI / 4
         Dim A0 As Double = CDbl(Form2.AreaGambo.Text)
 
         ' lv is the unthreaded length. lc is the part of the grip left for the thread, and it goes
@@ -169,7 +169,7 @@ Partial Public Class Form8
             ' Layer stiffness is c × (π·a²/4 − AreaGambo) / b. Example: a 30, c 210000, AreaGambo
             ' 78.5, b 10 gives 628.36 × 210000 / 10 ≈ 13195560 N/mm. Ks is computed from the
             ' rounded text just written, so the text must be set first.
-            txtRigidezzaSez1.Text = Math.Round((c1 * (Val((a1 * a1) * 3.141592653589793 / 4) - Val(Replace(Form2.AreaGambo.Text, Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, ".")))) / b1)
+            txtRigidezzaSez1.Text = Math.Round((c1 * (Val((a1 * a1) * Math.PI / 4) - Val(Replace(Form2.AreaGambo.Text, Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, ".")))) / b1)
             Ks1 = 1 / CDbl(txtRigidezzaSez1.Text)
 
         End If
@@ -187,7 +187,7 @@ Partial Public Class Form8
             txtRigidezzaSez2.Text = Math.Round((c2 * 8) * CDbl(Form2.AreaGambo.Text) / b2)
             Ks2 = 1 / CDbl(txtRigidezzaSez2.Text)
         Else
-            txtRigidezzaSez2.Text = Math.Round((c2 * (Val((a2 * a2) * 3.141592653589793 / 4) - Val(Replace(Form2.AreaGambo.Text, Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, ".")))) / b2)
+            txtRigidezzaSez2.Text = Math.Round((c2 * (Val((a2 * a2) * Math.PI / 4) - Val(Replace(Form2.AreaGambo.Text, Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, ".")))) / b2)
             Ks2 = 1 / CDbl(txtRigidezzaSez2.Text)
 
         End If
@@ -205,7 +205,7 @@ Partial Public Class Form8
             txtRigidezzaSez3.Text = Math.Round((c3 * 8) * CDbl(Form2.AreaGambo.Text) / b3)
             Ks3 = 1 / CDbl(txtRigidezzaSez3.Text)
         Else
-            txtRigidezzaSez3.Text = Math.Round((c3 * (Val((a3 * a3) * 3.141592653589793 / 4) - Val(Replace(Form2.AreaGambo.Text, Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, ".")))) / b3)
+            txtRigidezzaSez3.Text = Math.Round((c3 * (Val((a3 * a3) * Math.PI / 4) - Val(Replace(Form2.AreaGambo.Text, Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, ".")))) / b3)
             Ks3 = 1 / CDbl(txtRigidezzaSez3.Text)
 
         End If
@@ -225,7 +225,7 @@ Partial Public Class Form8
             txtRigidezzaSez4.Text = Math.Round((c4 * 8) * CDbl(Form2.AreaGambo.Text) / b4)
             Ks4 = 1 / CDbl(txtRigidezzaSez4.Text)
         Else
-            txtRigidezzaSez4.Text = Math.Round((c4 * (Val((a4 * a4) * 3.141592653589793 / 4) - Val(Replace(Form2.AreaGambo.Text, Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, ".")))) / b4)
+            txtRigidezzaSez4.Text = Math.Round((c4 * (Val((a4 * a4) * Math.PI / 4) - Val(Replace(Form2.AreaGambo.Text, Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, ".")))) / b4)
             Ks4 = 1 / CDbl(txtRigidezzaSez4.Text)
 
         End If
@@ -244,7 +244,7 @@ Partial Public Class Form8
             txtRigidezzaSez5.Text = Math.Round((c5 * 8) * CDbl(Form2.AreaGambo.Text) / b5)
             Ks5 = 1 / CDbl(txtRigidezzaSez5.Text)
         Else
-            txtRigidezzaSez5.Text = Math.Round((c5 * (Val((a5 * a5) * 3.141592653589793 / 4) - Val(Replace(Form2.AreaGambo.Text, Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, ".")))) / b5)
+            txtRigidezzaSez5.Text = Math.Round((c5 * (Val((a5 * a5) * Math.PI / 4) - Val(Replace(Form2.AreaGambo.Text, Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, ".")))) / b5)
             Ks5 = 1 / CDbl(txtRigidezzaSez5.Text)
 
         End If
@@ -262,7 +262,7 @@ Partial Public Class Form8
             txtRigidezzaSez6.Text = Math.Round((c6 * 8) * CDbl(Form2.AreaGambo.Text) / b6)
             Ks6 = 1 / CDbl(txtRigidezzaSez6.Text)
         Else
-            txtRigidezzaSez6.Text = Math.Round((c6 * (Val((a6 * a6) * 3.141592653589793 / 4) - Val(Replace(Form2.AreaGambo.Text, Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, ".")))) / b6)
+            txtRigidezzaSez6.Text = Math.Round((c6 * (Val((a6 * a6) * Math.PI / 4) - Val(Replace(Form2.AreaGambo.Text, Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, ".")))) / b6)
             Ks6 = 1 / CDbl(txtRigidezzaSez6.Text)
 
         End If
@@ -304,11 +304,11 @@ Partial Public Class Form8
         DataGridView1.Rows.Item(6).Cells(1).Value = Form2.DataGridView1.Rows.Item(6).Cells(4).Value
 
 
-        Dim Ap0 As Double = Math.Round(Val(Form2.DataGridView1.Rows.Item(0).Cells(5).Value * Form2.DataGridView1.Rows.Item(0).Cells(5).Value * 3.141592653589793 / 4))
-        Dim Ap1 As Double = Math.Round(Val(Form2.DataGridView1.Rows.Item(1).Cells(5).Value * Form2.DataGridView1.Rows.Item(1).Cells(5).Value * 3.141592653589793 / 4))
-        Dim Ap2 As Double = Math.Round(Val(Form2.DataGridView1.Rows.Item(2).Cells(5).Value * Form2.DataGridView1.Rows.Item(2).Cells(5).Value * 3.141592653589793 / 4))
-        Dim Ap3 As Double = Math.Round(Val(Form2.DataGridView1.Rows.Item(3).Cells(5).Value * Form2.DataGridView1.Rows.Item(3).Cells(5).Value * 3.141592653589793 / 4))
-        Dim Ap4 As Double = Math.Round(Val(Form2.DataGridView1.Rows.Item(4).Cells(5).Value * Form2.DataGridView1.Rows.Item(4).Cells(5).Value * 3.141592653589793 / 4))
+        Dim Ap0 As Double = Math.Round(Val(Form2.DataGridView1.Rows.Item(0).Cells(5).Value * Form2.DataGridView1.Rows.Item(0).Cells(5).Value * Math.PI / 4))
+        Dim Ap1 As Double = Math.Round(Val(Form2.DataGridView1.Rows.Item(1).Cells(5).Value * Form2.DataGridView1.Rows.Item(1).Cells(5).Value * Math.PI / 4))
+        Dim Ap2 As Double = Math.Round(Val(Form2.DataGridView1.Rows.Item(2).Cells(5).Value * Form2.DataGridView1.Rows.Item(2).Cells(5).Value * Math.PI / 4))
+        Dim Ap3 As Double = Math.Round(Val(Form2.DataGridView1.Rows.Item(3).Cells(5).Value * Form2.DataGridView1.Rows.Item(3).Cells(5).Value * Math.PI / 4))
+        Dim Ap4 As Double = Math.Round(Val(Form2.DataGridView1.Rows.Item(4).Cells(5).Value * Form2.DataGridView1.Rows.Item(4).Cells(5).Value * Math.PI / 4))
 
 
         ' Aa1 is the under-head area minus the part of the first layer's hole that lies beyond the
@@ -334,7 +334,7 @@ Partial Public Class Form8
         ElseIf a1 = 0 Then
             A11 = Math.Round(Val(80 * CDbl(Form2.AreaGambo.Text)) - Val(Form2.AreaGambo.Text))
         Else
-            A11 = Math.Round(Val(a1 * a1 * 3.141592653589793 / 4) - Val(Ap0))
+            A11 = Math.Round(Val(a1 * a1 * Math.PI / 4) - Val(Ap0))
         End If
 
         If c2 = 0 And b2 = 0 Then
@@ -342,7 +342,7 @@ Partial Public Class Form8
         ElseIf a2 = 0 Then
             A12 = Math.Round(Val(80 * CDbl(Form2.AreaGambo.Text)) - Val(Form2.AreaGambo.Text))
         Else
-            A12 = Math.Round(Val(a2 * a2 * 3.141592653589793 / 4) - Val(Ap1))
+            A12 = Math.Round(Val(a2 * a2 * Math.PI / 4) - Val(Ap1))
         End If
 
         If c3 = 0 And b3 = 0 Then
@@ -350,7 +350,7 @@ Partial Public Class Form8
         ElseIf a3 = 0 Then
             A13 = Math.Round(Val(80 * CDbl(Form2.AreaGambo.Text)) - Val(Form2.AreaGambo.Text))
         Else
-            A13 = Math.Round(Val(a3 * a3 * 3.141592653589793 / 4) - Val(Ap2))
+            A13 = Math.Round(Val(a3 * a3 * Math.PI / 4) - Val(Ap2))
         End If
 
         If c4 = 0 And b4 = 0 Then
@@ -358,7 +358,7 @@ Partial Public Class Form8
         ElseIf a4 = 0 Then
             A14 = Math.Round(Val(80 * CDbl(Form2.AreaGambo.Text)) - Val(Form2.AreaGambo.Text))
         Else
-            A14 = Math.Round(Val(a4 * a4 * 3.141592653589793 / 4) - Val(Ap3))
+            A14 = Math.Round(Val(a4 * a4 * Math.PI / 4) - Val(Ap3))
         End If
 
         If c5 = 0 And b5 = 0 Then
@@ -366,7 +366,7 @@ Partial Public Class Form8
         ElseIf a5 = 0 Then
             A15 = Math.Round(Val(80 * CDbl(Form2.AreaGambo.Text)) - Val(Form2.AreaGambo.Text))
         Else
-            A15 = Math.Round(Val(a5 * a5 * 3.141592653589793 / 4) - Val(Ap4))
+            A15 = Math.Round(Val(a5 * a5 * Math.PI / 4) - Val(Ap4))
         End If
 
 
@@ -378,7 +378,7 @@ Partial Public Class Form8
         Else
 
             ' Rows 5 and 6 have no hole area computed, so the shank area is subtracted instead.
-            A16 = Math.Round(Val(a6 * a6 * 3.141592653589793 / 4) - Val(Form2.AreaGambo.Text))
+            A16 = Math.Round(Val(a6 * a6 * Math.PI / 4) - Val(Form2.AreaGambo.Text))
         End If
 
         If c7 = 0 And b7 = 0 Then
@@ -386,7 +386,7 @@ Partial Public Class Form8
         ElseIf a7 = 0 Then
             A17 = Math.Round(Val(80 * CDbl(Form2.AreaGambo.Text)) - Val(Form2.AreaGambo.Text))
         Else
-            A17 = Math.Round(Val(a7 * a7 * 3.141592653589793 / 4) - Val(Form2.AreaGambo.Text))
+            A17 = Math.Round(Val(a7 * a7 * Math.PI / 4) - Val(Form2.AreaGambo.Text))
         End If
 
         ' This While block runs at most once, because it always ends in Exit While. It works as a
