@@ -28,9 +28,9 @@ Partial Public Class Form20
         ' A failed String-to-Double conversion anywhere below raises error 13 and jumps to err1.
         ' Any other error number ends the handler without a message.
         On Error GoTo err1
-        Dim rng6, rng12, rng42, rng48, rng54, rng66, rng72, rng78, rng84, rng92, rng96, rng102, rng108, rng114, rng120 As Double
-        Dim dia, page, engrtppm, span1, span2, span3, span4, span5, forz, RM_min As Double
-        Dim Cm8e5a, Cm8e6ah, Cm8e6ag, Cm8e6af, Cm8e6a, Cm8e5b, Cm8e7, Cm8e7n, Cm8e6, Cm8e6c, Cm8e0a, Cm8e0b, Cm8e1, Cm8e2a, Cm8e3 As Double
+        Dim area4, area5, area6, area7, area8 As Double
+        Dim diametro1, diametro2, diametroPrimitivo, D2max4, D2max5, D2max6, D2max7, D2max8, forz, RM_min As Double
+        Dim delta4, delta5, delta6, delta7, delta8, flank4, flank5, flank6, flank7, flank8, width4, width5, width6, width7, width8 As Double
         Dim key As Microsoft.Win32.RegistryKey
         Dim keyname As String
         Dim nome As String
@@ -110,197 +110,197 @@ Partial Public Class Form20
         TextBox5.Text = TextBox21.Text * TextBox23.Text
         ' These three boxes are not checked above, so empty or non-numeric text here also jumps to
         ' err1.
-        dia = TextBox30.Text
-        page = TextBox43.Text
-        engrtppm = TextBox36.Text
+        diametro1 = TextBox30.Text
+        diametro2 = TextBox43.Text
+        diametroPrimitivo = TextBox36.Text
         forz = TextBox31.Text
         RM_min = TextBox5.Text
 
-        ' The deviation terms are divided by 1000 before being added to engrtppm, so they are in
+        ' D2maxN is the largest pitch diameter of the nut thread in tolerance grade N. The deviation
+        ' terms are divided by 1000 before being added to diametroPrimitivo, so they are in
         ' thousandths of its unit.
-        span1 = engrtppm + (Hmadrevite + TD2m4) / 1000
-        Cm8e5a = dia - span1
-        ' 0.5773 is tan 30°. Width = 2·(dia − span)·0.5773 + passo/2. For example, dia 20, span
-        ' 1.5 and passo 2.5 give 18.5·0.5773 = 10.68, doubled 21.36, plus 1.25 = 22.61.
-        Cm8e6ah = Cm8e5a * 0.5773
-        Cm8e0a = Cm8e6ah + Cm8e6ah + (passo / 2)
+        D2max4 = diametroPrimitivo + (Hmadrevite + TD2m4) / 1000
+        delta4 = diametro1 - D2max4
+        ' 0.5773 is tan 30°. Width = 2·(diametro1 − D2max)·0.5773 + passo/2. For example,
+        ' diametro1 20, D2max 1.5 and passo 2.5 give 18.5·0.5773 = 10.68, doubled 21.36, plus 1.25
+        ' = 22.61.
+        flank4 = delta4 * 0.5773
+        width4 = flank4 + flank4 + (passo / 2)
         ' The area is π · width · diameter · engaged threads, and the cell shows 1.5 · load / area
         ' rounded to 2 places.
-        rng6 = Math.PI * Cm8e0a * dia * TextBox24.Text
-        DataGridView1.Rows(0).Cells(0).Value = Math.Round(1.5 * (forz / rng6), 2)
+        area4 = Math.PI * width4 * diametro1 * TextBox24.Text
+        DataGridView1.Rows(0).Cells(0).Value = Math.Round(1.5 * (forz / area4), 2)
 
-        span2 = engrtppm + (Hmadrevite + TD2m5) / 1000
-        Cm8e5b = dia - span2
-        Cm8e6ag = Cm8e5b * 0.5773
-        Cm8e0b = Cm8e6ag + Cm8e6ag + (passo / 2)
-        rng12 = Math.PI * Cm8e0b * dia * TextBox24.Text
-        DataGridView1.Rows(0).Cells(1).Value = Math.Round(1.5 * (forz / rng12), 2)
+        D2max5 = diametroPrimitivo + (Hmadrevite + TD2m5) / 1000
+        delta5 = diametro1 - D2max5
+        flank5 = delta5 * 0.5773
+        width5 = flank5 + flank5 + (passo / 2)
+        area5 = Math.PI * width5 * diametro1 * TextBox24.Text
+        DataGridView1.Rows(0).Cells(1).Value = Math.Round(1.5 * (forz / area5), 2)
 
-        span3 = engrtppm + (Hmadrevite + TD2m6) / 1000
-        Cm8e6 = dia - span3
-        Cm8e6af = Cm8e6 * 0.5773
-        Cm8e1 = Cm8e6af + Cm8e6af + (passo / 2)
-        rng42 = Math.PI * Cm8e1 * dia * TextBox24.Text
-        DataGridView1.Rows(0).Cells(2).Value = Math.Round(1.5 * (forz / rng42), 2)
+        D2max6 = diametroPrimitivo + (Hmadrevite + TD2m6) / 1000
+        delta6 = diametro1 - D2max6
+        flank6 = delta6 * 0.5773
+        width6 = flank6 + flank6 + (passo / 2)
+        area6 = Math.PI * width6 * diametro1 * TextBox24.Text
+        DataGridView1.Rows(0).Cells(2).Value = Math.Round(1.5 * (forz / area6), 2)
 
-        span4 = engrtppm + (Hmadrevite + TD2m7) / 1000
+        D2max7 = diametroPrimitivo + (Hmadrevite + TD2m7) / 1000
         ' A zero TD2m7 shows "-" instead of a computed value. The same rule applies to TD2m8 in
         ' column 4.
         If TD2m7 = 0 Then
             DataGridView1.Rows(0).Cells(3).Value = "-"
         Else
-            Cm8e7 = dia - span4
-            Cm8e6a = Cm8e7 * 0.5773
-            Cm8e2a = Cm8e6a + Cm8e6a + (passo / 2)
-            rng48 = Math.PI * Cm8e2a * dia * TextBox24.Text
-            DataGridView1.Rows(0).Cells(3).Value = Math.Round(1.5 * (forz / rng48), 2)
+            delta7 = diametro1 - D2max7
+            flank7 = delta7 * 0.5773
+            width7 = flank7 + flank7 + (passo / 2)
+            area7 = Math.PI * width7 * diametro1 * TextBox24.Text
+            DataGridView1.Rows(0).Cells(3).Value = Math.Round(1.5 * (forz / area7), 2)
         End If
 
-        span5 = engrtppm + (Hmadrevite + TD2m8) / 1000
+        D2max8 = diametroPrimitivo + (Hmadrevite + TD2m8) / 1000
         If TD2m8 = 0 Then
             DataGridView1.Rows(0).Cells(4).Value = "-"
         Else
-            Cm8e7n = dia - span5
-            Cm8e6c = Cm8e7n * 0.5773
-            Cm8e3 = Cm8e6c + Cm8e6c + (passo / 2)
-            rng54 = Math.PI * Cm8e3 * dia * TextBox24.Text
-            DataGridView1.Rows(0).Cells(4).Value = Math.Round(1.5 * (forz / rng54), 2)
+            delta8 = diametro1 - D2max8
+            flank8 = delta8 * 0.5773
+            width8 = flank8 + flank8 + (passo / 2)
+            area8 = Math.PI * width8 * diametro1 * TextBox24.Text
+            DataGridView1.Rows(0).Cells(4).Value = Math.Round(1.5 * (forz / area8), 2)
         End If
 
 
         ' DataGridView2 repeats the DataGridView1 steps with Gmadrevite in place of Hmadrevite.
-        span1 = engrtppm + (Gmadrevite + TD2m4) / 1000
-        Cm8e5a = dia - span1
-        Cm8e6ah = Cm8e5a * 0.5773
-        Cm8e0a = Cm8e6ah + Cm8e6ah + (passo / 2)
-        rng66 = Math.PI * Cm8e0a * dia * TextBox24.Text
-        DataGridView2.Rows(0).Cells(0).Value = Math.Round(1.5 * (forz / rng66), 2)
+        D2max4 = diametroPrimitivo + (Gmadrevite + TD2m4) / 1000
+        delta4 = diametro1 - D2max4
+        flank4 = delta4 * 0.5773
+        width4 = flank4 + flank4 + (passo / 2)
+        area4 = Math.PI * width4 * diametro1 * TextBox24.Text
+        DataGridView2.Rows(0).Cells(0).Value = Math.Round(1.5 * (forz / area4), 2)
 
-        span2 = engrtppm + (Gmadrevite + TD2m5) / 1000
-        Cm8e5b = dia - span2
-        Cm8e6ag = Cm8e5b * 0.5773
-        Cm8e0b = Cm8e6ag + Cm8e6ag + (passo / 2)
-        rng72 = Math.PI * Cm8e0b * dia * TextBox24.Text
-        DataGridView2.Rows(0).Cells(1).Value = Math.Round(1.5 * (forz / rng72), 2)
+        D2max5 = diametroPrimitivo + (Gmadrevite + TD2m5) / 1000
+        delta5 = diametro1 - D2max5
+        flank5 = delta5 * 0.5773
+        width5 = flank5 + flank5 + (passo / 2)
+        area5 = Math.PI * width5 * diametro1 * TextBox24.Text
+        DataGridView2.Rows(0).Cells(1).Value = Math.Round(1.5 * (forz / area5), 2)
 
-        span3 = engrtppm + (Gmadrevite + TD2m6) / 1000
-        Cm8e6 = dia - span3
-        Cm8e6af = Cm8e6 * 0.5773
-        Cm8e1 = Cm8e6af + Cm8e6af + (passo / 2)
-        rng78 = Math.PI * Cm8e1 * dia * TextBox24.Text
-        DataGridView2.Rows(0).Cells(2).Value = Math.Round(1.5 * (forz / rng78), 2)
+        D2max6 = diametroPrimitivo + (Gmadrevite + TD2m6) / 1000
+        delta6 = diametro1 - D2max6
+        flank6 = delta6 * 0.5773
+        width6 = flank6 + flank6 + (passo / 2)
+        area6 = Math.PI * width6 * diametro1 * TextBox24.Text
+        DataGridView2.Rows(0).Cells(2).Value = Math.Round(1.5 * (forz / area6), 2)
 
         If TD2m7 = 0 Then
             DataGridView2.Rows(0).Cells(3).Value = "-"
         Else
-            span4 = engrtppm + (Gmadrevite + TD2m7) / 1000
-            Cm8e7 = dia - span4
-            Cm8e6a = Cm8e7 * 0.5773
-            Cm8e2a = Cm8e6a + Cm8e6a + (passo / 2)
-            rng84 = Math.PI * Cm8e2a * dia * TextBox24.Text
-            DataGridView2.Rows(0).Cells(3).Value = Math.Round(1.5 * (forz / rng84), 2)
+            D2max7 = diametroPrimitivo + (Gmadrevite + TD2m7) / 1000
+            delta7 = diametro1 - D2max7
+            flank7 = delta7 * 0.5773
+            width7 = flank7 + flank7 + (passo / 2)
+            area7 = Math.PI * width7 * diametro1 * TextBox24.Text
+            DataGridView2.Rows(0).Cells(3).Value = Math.Round(1.5 * (forz / area7), 2)
         End If
 
         If TD2m8 = 0 Then
             DataGridView2.Rows(0).Cells(4).Value = "-"
         Else
-            span5 = engrtppm + (Gmadrevite + TD2m8) / 1000
-            Cm8e7n = dia - span5
-            Cm8e6c = Cm8e7n * 0.5773
-            Cm8e3 = Cm8e6c + Cm8e6c + (passo / 2)
-            rng108 = Math.PI * Cm8e3 * dia * TextBox24.Text
-            DataGridView2.Rows(0).Cells(4).Value = Math.Round(1.5 * (forz / rng108), 2)
+            D2max8 = diametroPrimitivo + (Gmadrevite + TD2m8) / 1000
+            delta8 = diametro1 - D2max8
+            flank8 = delta8 * 0.5773
+            width8 = flank8 + flank8 + (passo / 2)
+            area8 = Math.PI * width8 * diametro1 * TextBox24.Text
+            DataGridView2.Rows(0).Cells(4).Value = Math.Round(1.5 * (forz / area8), 2)
         End If
 
 
-        ' DataGridView3 and DataGridView4 use page in place of dia, with Hmadrevite and Gmadrevite
+        ' DataGridView3 and DataGridView4 use diametro2 in place of diametro1, with Hmadrevite and Gmadrevite
         ' respectively.
-        span1 = engrtppm + (Hmadrevite + TD2m4) / 1000
-        Cm8e5a = page - span1
-        Cm8e6ah = Cm8e5a * 0.5773
-        Cm8e0a = Cm8e6ah + Cm8e6ah + (passo / 2)
-        rng92 = Math.PI * Cm8e0a * page * TextBox24.Text
-        DataGridView3.Rows(0).Cells(0).Value = Math.Round(1.5 * (forz / rng92), 2)
+        D2max4 = diametroPrimitivo + (Hmadrevite + TD2m4) / 1000
+        delta4 = diametro2 - D2max4
+        flank4 = delta4 * 0.5773
+        width4 = flank4 + flank4 + (passo / 2)
+        area4 = Math.PI * width4 * diametro2 * TextBox24.Text
+        DataGridView3.Rows(0).Cells(0).Value = Math.Round(1.5 * (forz / area4), 2)
 
-        span2 = engrtppm + (Hmadrevite + TD2m5) / 1000
-        Cm8e5b = page - span2
-        Cm8e6ag = Cm8e5b * 0.5773
-        Cm8e0b = Cm8e6ag + Cm8e6ag + (passo / 2)
-        rng96 = Math.PI * Cm8e0b * page * TextBox24.Text
-        DataGridView3.Rows(0).Cells(1).Value = Math.Round(1.5 * (forz / rng96), 2)
+        D2max5 = diametroPrimitivo + (Hmadrevite + TD2m5) / 1000
+        delta5 = diametro2 - D2max5
+        flank5 = delta5 * 0.5773
+        width5 = flank5 + flank5 + (passo / 2)
+        area5 = Math.PI * width5 * diametro2 * TextBox24.Text
+        DataGridView3.Rows(0).Cells(1).Value = Math.Round(1.5 * (forz / area5), 2)
 
-        span3 = engrtppm + (Hmadrevite + TD2m6) / 1000
-        Cm8e6 = page - span3
-        Cm8e6af = Cm8e6 * 0.5773
-        Cm8e1 = Cm8e6af + Cm8e6af + (passo / 2)
-        rng102 = Math.PI * Cm8e1 * page * TextBox24.Text
-        DataGridView3.Rows(0).Cells(2).Value = Math.Round(1.5 * (forz / rng102), 2)
+        D2max6 = diametroPrimitivo + (Hmadrevite + TD2m6) / 1000
+        delta6 = diametro2 - D2max6
+        flank6 = delta6 * 0.5773
+        width6 = flank6 + flank6 + (passo / 2)
+        area6 = Math.PI * width6 * diametro2 * TextBox24.Text
+        DataGridView3.Rows(0).Cells(2).Value = Math.Round(1.5 * (forz / area6), 2)
 
         If TD2m7 = 0 Then
             DataGridView3.Rows(0).Cells(3).Value = "-"
         Else
-            span4 = engrtppm + (Hmadrevite + TD2m7) / 1000
-            Cm8e7 = page - span4
-            Cm8e6a = Cm8e7 * 0.5773
-            Cm8e2a = Cm8e6a + Cm8e6a + (passo / 2)
-            rng114 = Math.PI * Cm8e2a * page * TextBox24.Text
-            DataGridView3.Rows(0).Cells(3).Value = Math.Round(1.5 * (forz / rng114), 2)
+            D2max7 = diametroPrimitivo + (Hmadrevite + TD2m7) / 1000
+            delta7 = diametro2 - D2max7
+            flank7 = delta7 * 0.5773
+            width7 = flank7 + flank7 + (passo / 2)
+            area7 = Math.PI * width7 * diametro2 * TextBox24.Text
+            DataGridView3.Rows(0).Cells(3).Value = Math.Round(1.5 * (forz / area7), 2)
         End If
 
         If TD2m8 = 0 Then
             DataGridView3.Rows(0).Cells(4).Value = "-"
         Else
-            span5 = engrtppm + (Hmadrevite + TD2m8) / 1000
-            Cm8e7n = page - span5
-            Cm8e6c = Cm8e7n * 0.5773
-            Cm8e3 = Cm8e6c + Cm8e6c + (passo / 2)
-            rng120 = Math.PI * Cm8e3 * page * TextBox24.Text
-            DataGridView3.Rows(0).Cells(4).Value = Math.Round(1.5 * (forz / rng120), 2)
+            D2max8 = diametroPrimitivo + (Hmadrevite + TD2m8) / 1000
+            delta8 = diametro2 - D2max8
+            flank8 = delta8 * 0.5773
+            width8 = flank8 + flank8 + (passo / 2)
+            area8 = Math.PI * width8 * diametro2 * TextBox24.Text
+            DataGridView3.Rows(0).Cells(4).Value = Math.Round(1.5 * (forz / area8), 2)
         End If
 
-        span1 = engrtppm + (Gmadrevite + TD2m4) / 1000
-        Cm8e5a = page - span1
-        Cm8e6ah = Cm8e5a * 0.5773
-        Cm8e0a = Cm8e6ah + Cm8e6ah + (passo / 2)
-        ' The rng variables from DataGridView1 are reused here. Their earlier results are already
-        ' written to the grid, so overwriting them changes nothing shown.
-        rng6 = Math.PI * Cm8e0a * page * TextBox24.Text
-        DataGridView4.Rows(0).Cells(0).Value = Math.Round(1.5 * (forz / rng6), 2)
+        D2max4 = diametroPrimitivo + (Gmadrevite + TD2m4) / 1000
+        delta4 = diametro2 - D2max4
+        flank4 = delta4 * 0.5773
+        width4 = flank4 + flank4 + (passo / 2)
+        area4 = Math.PI * width4 * diametro2 * TextBox24.Text
+        DataGridView4.Rows(0).Cells(0).Value = Math.Round(1.5 * (forz / area4), 2)
 
-        span2 = engrtppm + (Gmadrevite + TD2m5) / 1000
-        Cm8e5b = page - span2
-        Cm8e6ag = Cm8e5b * 0.5773
-        Cm8e0b = Cm8e6ag + Cm8e6ag + (passo / 2)
-        rng12 = Math.PI * Cm8e0b * page * TextBox24.Text
-        DataGridView4.Rows(0).Cells(1).Value = Math.Round(1.5 * (forz / rng12), 2)
+        D2max5 = diametroPrimitivo + (Gmadrevite + TD2m5) / 1000
+        delta5 = diametro2 - D2max5
+        flank5 = delta5 * 0.5773
+        width5 = flank5 + flank5 + (passo / 2)
+        area5 = Math.PI * width5 * diametro2 * TextBox24.Text
+        DataGridView4.Rows(0).Cells(1).Value = Math.Round(1.5 * (forz / area5), 2)
 
-        span3 = engrtppm + (Gmadrevite + TD2m6) / 1000
-        Cm8e6 = page - span3
-        Cm8e6af = Cm8e6 * 0.5773
-        Cm8e1 = Cm8e6af + Cm8e6af + (passo / 2)
-        rng42 = Math.PI * Cm8e1 * page * TextBox24.Text
-        DataGridView4.Rows(0).Cells(2).Value = Math.Round(1.5 * (forz / rng42), 2)
+        D2max6 = diametroPrimitivo + (Gmadrevite + TD2m6) / 1000
+        delta6 = diametro2 - D2max6
+        flank6 = delta6 * 0.5773
+        width6 = flank6 + flank6 + (passo / 2)
+        area6 = Math.PI * width6 * diametro2 * TextBox24.Text
+        DataGridView4.Rows(0).Cells(2).Value = Math.Round(1.5 * (forz / area6), 2)
 
         If TD2m7 = 0 Then
             DataGridView4.Rows(0).Cells(3).Value = "-"
         Else
-            span4 = engrtppm + (Gmadrevite + TD2m7) / 1000
-            Cm8e7 = page - span4
-            Cm8e6a = Cm8e7 * 0.5773
-            Cm8e2a = Cm8e6a + Cm8e6a + (passo / 2)
-            rng48 = Math.PI * Cm8e2a * page * TextBox24.Text
-            DataGridView4.Rows(0).Cells(3).Value = Math.Round(1.5 * (forz / rng48), 2)
+            D2max7 = diametroPrimitivo + (Gmadrevite + TD2m7) / 1000
+            delta7 = diametro2 - D2max7
+            flank7 = delta7 * 0.5773
+            width7 = flank7 + flank7 + (passo / 2)
+            area7 = Math.PI * width7 * diametro2 * TextBox24.Text
+            DataGridView4.Rows(0).Cells(3).Value = Math.Round(1.5 * (forz / area7), 2)
         End If
 
         If TD2m8 = 0 Then
             DataGridView4.Rows(0).Cells(4).Value = "-"
         Else
-            span5 = engrtppm + (Gmadrevite + TD2m8) / 1000
-            Cm8e7n = page - span5
-            Cm8e6c = Cm8e7n * 0.5773
-            Cm8e3 = Cm8e6c + Cm8e6c + (passo / 2)
-            rng54 = Math.PI * Cm8e3 * page * TextBox24.Text
-            DataGridView4.Rows(0).Cells(4).Value = Math.Round(1.5 * (forz / rng54), 2)
+            D2max8 = diametroPrimitivo + (Gmadrevite + TD2m8) / 1000
+            delta8 = diametro2 - D2max8
+            flank8 = delta8 * 0.5773
+            width8 = flank8 + flank8 + (passo / 2)
+            area8 = Math.PI * width8 * diametro2 * TextBox24.Text
+            DataGridView4.Rows(0).Cells(4).Value = Math.Round(1.5 * (forz / area8), 2)
         End If
 
         ' A cell below RM_min turns light green, a cell equal to it yellow and a cell above it
@@ -408,7 +408,7 @@ err1:
             rif = "h"
         End If
         ' The list is rebuilt on every keystroke in the diameter box.
-        Prova()
+        LoadPitchList()
     End Sub
 
     ''' <summary>
@@ -416,7 +416,7 @@ err1:
     ''' character at position 172 of the last matching line. Matching lines must be at least 173
     ''' characters long, or Substring throws.
     ''' </summary>
-    Private Sub Prova()
+    Private Sub LoadPitchList()
         I = 1
 
         ListBox1.Items.Clear()
