@@ -15,8 +15,8 @@ Public Class Form11
                 riga = reader2.ReadLine
                 ' The first line is skipped as a header, so list item i matches data line i+1. The
                 ' selection handlers rely on this pairing.
-                Dim canna_barile As String = riga.Substring(0, 9)
-                ListBox1.Items.Add(canna_barile)
+                Dim codiceBullone As String = riga.Substring(0, 9)
+                ListBox1.Items.Add(codiceBullone)
             Loop
         End Using
 
@@ -40,7 +40,7 @@ Public Class Form11
         Dim codice As String = ""
         Dim diametro As Double
         Dim Passo As Double
-        Dim Dhole As Double
+        Dim diametroPrimitivo As Double
         Dim area As Double
 
         Dim contatore As Integer = 1
@@ -62,7 +62,7 @@ Public Class Form11
                     ' throws.
                     diametro = record.Substring(11, 8)
                     Passo = record.Substring(19, 5)
-                    Dhole = record.Substring(25, 8)
+                    diametroPrimitivo = record.Substring(25, 8)
                     area = record.Substring(79, 9)
                 End If
 
@@ -73,10 +73,10 @@ Public Class Form11
 
 
         txtDescrizioneSceltaBullone.Text = Trim(codice)
-        txtDiametroBullone.Text = Val(diametro)
-        txtPassoFiletto.Text = Val(Passo)
-        txtDiametroPrimitivo.Text = Val(Dhole)
-        txtAreaResistente.Text = Val(area)
+        txtDiametroBullone.Text = diametro
+        txtPassoFiletto.Text = Passo
+        txtDiametroPrimitivo.Text = diametroPrimitivo
+        txtAreaResistente.Text = area
     End Sub
 
     Private Sub ListBox2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox2.SelectedIndexChanged
@@ -108,8 +108,8 @@ Public Class Form11
         End Using
 
         txtDescrizioneCklasseResistenza.Text = Trim(codice)
-        txtLimiteRottura.Text = Val(rottura)
-        txtLimiteSnervamento.Text = Val(snervamentoIS)
+        txtLimiteRottura.Text = rottura
+        txtLimiteSnervamento.Text = snervamentoIS
 
     End Sub
 
@@ -192,7 +192,7 @@ Public Class Form11
         ' mm, so the division turns N·mm into N·m. F is read back from the preload box, so it is
         ' the value already rounded to 2 decimals. Example: F=10000, μhead=0.12, d=10, P=1.5,
         ' d2=9.026, μthread=0.12 gives (7800 + 8645.4)/1000 = 16.45 N·m.
-        txtCoppiaSerraggioSuggerita.Text = Math.Round((((CDbl(txtPrecaricoMaxAmmissibile.Text) * CDbl(txtCoefficienteAttritoSottoTesta.Text) * 1.3 * (CDbl(txtDiametroBullone.Text) / 2)) + (CDbl(txtPrecaricoMaxAmmissibile.Text) * (Val(0.159 * CDbl(txtPassoFiletto.Text)) + (0.578 * CDbl(txtDiametroPrimitivo.Text) * CDbl(txtCoefficienteAttritoFiletto.Text))))) / 1000), 2)
+        txtCoppiaSerraggioSuggerita.Text = Math.Round((((CDbl(txtPrecaricoMaxAmmissibile.Text) * CDbl(txtCoefficienteAttritoSottoTesta.Text) * 1.3 * (CDbl(txtDiametroBullone.Text) / 2)) + (CDbl(txtPrecaricoMaxAmmissibile.Text) * (0.159 * CDbl(txtPassoFiletto.Text) + (0.578 * CDbl(txtDiametroPrimitivo.Text) * CDbl(txtCoefficienteAttritoFiletto.Text))))) / 1000), 2)
 
 ' The normal path also falls through to this label. Err.Number is 0 then, so no message appears.
 ' Only error 13 (type mismatch) is reported.
@@ -246,7 +246,6 @@ errore:
     Private Sub Button4_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         Dim percorso As String = My.Computer.FileSystem.CurrentDirectory & "\pdf\catalogo-completo.pdf"
         If My.Computer.FileSystem.FileExists(percorso) Then
-            Dim proc As New Process
             ' This opens the file with the shell's default PDF handler. If the file is absent,
             ' nothing happens.
             System.Diagnostics.Process.Start(percorso)

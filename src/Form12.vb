@@ -11,13 +11,13 @@ Public Class Form12
     Private Sub Form12_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         'READ A CSV FILE inside the list box 1
-        Dim m As String
+        Dim percorso As String
         ' The first line of the table is a header. Each later row holds the name in columns 0-75,
         ' the maximum in 77-84 and the minimum in 90-97. A row shorter than 76 characters throws
         ' here.
-        m = My.Computer.FileSystem.CurrentDirectory & "\database\virgola\coeff-attrito-materiali.txt"
+        percorso = My.Computer.FileSystem.CurrentDirectory & "\database\virgola\coeff-attrito-materiali.txt"
 
-        Using reader As New StreamReader(m)
+        Using reader As New StreamReader(percorso)
             Dim [record] As String = reader.ReadLine
             Do Until reader.EndOfStream
 
@@ -32,10 +32,8 @@ Public Class Form12
 
         ' Both lists are filled from the same rows in file order, so a list index also gives the
         ' data row in the file.
-        Dim z As String
-        z = My.Computer.FileSystem.CurrentDirectory & "\database\virgola\coeff-attrito-materiali.txt"
 
-        Using reader As New StreamReader(z)
+        Using reader As New StreamReader(percorso)
             Dim [record] As String = reader.ReadLine
 
             Do Until reader.EndOfStream
@@ -56,7 +54,7 @@ Public Class Form12
 
         Dim ind As Integer
         Dim str As String = ""
-        Dim n1 As String
+        Dim percorso As String
 
 
         Dim max As Double
@@ -68,9 +66,9 @@ Public Class Form12
         ' ind is 0, nothing matches and max and min stay 0.
         ind = ListBox1.SelectedIndex + 1
 
-        n1 = My.Computer.FileSystem.CurrentDirectory & "\database\virgola\coeff-attrito-materiali.txt"
+        percorso = My.Computer.FileSystem.CurrentDirectory & "\database\virgola\coeff-attrito-materiali.txt"
 
-        Using reader As New StreamReader(n1)
+        Using reader As New StreamReader(percorso)
             [record] = reader.ReadLine
             Do Until reader.EndOfStream
                 [record] = reader.ReadLine
@@ -90,13 +88,13 @@ Public Class Form12
 
         End Using
 
-        txtCoefficienteAttritoTestaMax.Text = Val(max)
+        txtCoefficienteAttritoTestaMax.Text = max
 
         ' The mean is the midpoint of the two limits, e.g. 0.14 and 0.10 give 0.12. Setting this
         ' box fires its TextChanged handler.
         txtCoefficienteAttritoTestaMedio.Text = (max + min) / 2
 
-        txtCoefficienteAttritoTestaMin.Text = Val(min)
+        txtCoefficienteAttritoTestaMin.Text = min
         ' The mean's handler has copied the mean; a checked maximum or minimum takes its place.
         RadioButton1_CheckedChanged(RadioButton1, e)
         RadioButton3_CheckedChanged(RadioButton3, e)
@@ -135,7 +133,7 @@ Public Class Form12
 
         Dim ind As Integer
         Dim str As String = ""
-        Dim n1 As String = ""
+        Dim percorso As String = ""
         Dim max As Double
         Dim min As Double
 
@@ -144,9 +142,9 @@ Public Class Form12
 
         ind = ListBox2.SelectedIndex + 1
 
-        n1 = My.Computer.FileSystem.CurrentDirectory & "\database\virgola\coeff-attrito-materiali.txt"
+        percorso = My.Computer.FileSystem.CurrentDirectory & "\database\virgola\coeff-attrito-materiali.txt"
 
-        Using reader As New StreamReader(n1)
+        Using reader As New StreamReader(percorso)
             record1 = reader.ReadLine
             Do Until reader.EndOfStream
                 [record] = reader.ReadLine
@@ -163,11 +161,11 @@ Public Class Form12
 
         End Using
 
-        txtCoefficienteAttitoFilettoMax.Text = Val(max)
+        txtCoefficienteAttitoFilettoMax.Text = max
 
         txtCoefficienteAttritoFilettoMedio.Text = (max + min) / 2
 
-        txtCoefficienteAttritoFilettoMin.Text = Val(min)
+        txtCoefficienteAttritoFilettoMin.Text = min
         RadioButton4_CheckedChanged(RadioButton4, e)
         RadioButton6_CheckedChanged(RadioButton6, e)
 

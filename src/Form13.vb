@@ -38,7 +38,6 @@ Public Class Form13
             ProgressBar1.Value = ProgressBar1.Minimum
         End If
 
-        Dim E2bul, E3bul, E4bul As Double
         Dim k As Double
         Dim StrDB1, StrDB2, StrDB3 As String
 
@@ -46,7 +45,7 @@ Public Class Form13
         For i = 1 To 5000
             ' The default Maximum of 100 is reached after 100 of the 5000 steps. Increment stops
             ' at Maximum.
-            ProgressBar1.Increment(2 / 2)
+            ProgressBar1.Increment(1)
 
         Next
 
@@ -62,7 +61,6 @@ Public Class Form13
         ' Required stress area, for example 10000 / 432 = 23.148, rounded to 23.15.
         k = Math.Round(F0bul / Sigma_p_min_8_8, 2)
 
-        E2bul = Math.Sqrt(k * 4 / Math.PI)
 
 
         ' This path is relative to the current directory, which the start sets to the program
@@ -105,10 +103,8 @@ Public Class Form13
 
         k = Math.Round(F0bul / Sigma_p_min_10_9, 2)
 
-        E4bul = Math.Sqrt(k * 4 / Math.PI)
 
 
-        StrDB2 = My.Computer.FileSystem.CurrentDirectory & "\database\virgola\Iso-724.txt"
 
         ' StrDB3 still holds the table path here. It is overwritten with a size only inside the
         ' last loop.
@@ -143,10 +139,8 @@ Public Class Form13
 
         k = Math.Round(F0bul / Sigma_p_min_12_9, 2)
 
-        E3bul = Math.Sqrt(k * 4 / Math.PI)
 
 
-        StrDB1 = My.Computer.FileSystem.CurrentDirectory & "\database\virgola\Iso-724.txt"
 
         txtBulloneSuggeritoPerClasse12.Text = ""
         Using db3Stream As New System.IO.StreamReader(StrDB3)

@@ -172,7 +172,7 @@ Err_Handler:
         End Using
 
 
-        txtTighteningFactor.Text = Val(tighteningfactor)
+        txtTighteningFactor.Text = tighteningfactor
     End Sub
 
 

@@ -145,12 +145,12 @@ Public Class Form3
 
         ' Assegna i valori ai controlli UI
         txtDescrizione.Text = idFiletto
-        txtDiametroBullone.Text = Val(diametroBullone)
-        txtPassoFiletto.Text = Val(passoFiletto)
-        txtAreaResistente.Text = Val(areaResistente)
-        txtDiametroPrimitivo.Text = Val(diametroPrimitivo)
-        txtDiametroNocciolo.Text = Val(diametroNocciolo)
-        txtAreaGambo.Text = Val(areaGambo)
+        txtDiametroBullone.Text = diametroBullone
+        txtPassoFiletto.Text = passoFiletto
+        txtAreaResistente.Text = areaResistente
+        txtDiametroPrimitivo.Text = diametroPrimitivo
+        txtDiametroNocciolo.Text = diametroNocciolo
+        txtAreaGambo.Text = areaGambo
 
     End Sub
 #End Region

@@ -43,8 +43,8 @@ Public Class Form4
         End Using
 
         txtClasseResistenza.Text = Trim(codice)
-        txtLimiteRottura.Text = Val(rottura)
-        txtLimiteSnervamento.Text = Val(snervamento)
+        txtLimiteRottura.Text = rottura
+        txtLimiteSnervamento.Text = snervamento
     End Sub
 
     Private Sub txtCoefficienteSicurezza_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtCoefficienteSicurezza.TextChanged

@@ -2,12 +2,12 @@ Public Class Form7
     Dim record As String
     Dim record1 As String
     Private Sub Form7_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim fileReader As String
-        fileReader = My.Computer.FileSystem.CurrentDirectory & "\database\virgola\coeff-attrito-materiali.txt"
+        Dim percorso As String
+        percorso = My.Computer.FileSystem.CurrentDirectory & "\database\virgola\coeff-attrito-materiali.txt"
 
         Dim temp As String
 
-        Using reader As New System.IO.StreamReader(fileReader)
+        Using reader As New System.IO.StreamReader(percorso)
             ' The first line is a header and is read only to be skipped.
             temp = reader.ReadLine()
 
@@ -26,9 +26,8 @@ Public Class Form7
             Loop
         End Using 'termina l'utilizzo del file aperto.txt
 
-        fileReader = My.Computer.FileSystem.CurrentDirectory & "\database\virgola\coeff-attrito-materiali.txt"
 
-        Using reader As New System.IO.StreamReader(fileReader)
+        Using reader As New System.IO.StreamReader(percorso)
             temp = reader.ReadLine()
 
             Do While reader.EndOfStream <> True
@@ -44,26 +43,26 @@ Public Class Form7
 
     Private Sub ListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox1.SelectedIndexChanged
         Dim matchString As String = ""
-        Dim selección As Integer
-        Dim fileReader As String
+        Dim scelta As Integer
+        Dim percorso As String
         Dim coeff1 As Double
         Dim coeff2 As Double
         Dim i As Integer
         i = 1
         ' The counter i starts at 1 on the first data line, so this is SelectedIndex + 1. If the
         ' selection is cleared, this gives 0, nothing matches, and every box shows 0.
-        selección = ListBox1.SelectedIndex + 1
+        scelta = ListBox1.SelectedIndex + 1
 
 
-        fileReader = My.Computer.FileSystem.CurrentDirectory & "\database\virgola\coeff-attrito-materiali.txt"
+        percorso = My.Computer.FileSystem.CurrentDirectory & "\database\virgola\coeff-attrito-materiali.txt"
 
-        Using reader As New System.IO.StreamReader(fileReader)
+        Using reader As New System.IO.StreamReader(percorso)
             record = reader.ReadLine()
 
             Do While reader.EndOfStream <> True
                 record = reader.ReadLine()
 
-                If i = selección Then
+                If i = scelta Then
                     matchString = (record.Substring(0, 76))
                     ' Data lines must be at least 98 characters long. The maximum is read from
                     ' columns 77 to 84 and the minimum from 90 to 97, and each string is converted
@@ -76,10 +75,10 @@ Public Class Form7
 
         End Using
 
-        txtValoreMassimoSottoTesta.Text = Val(coeff1)
+        txtValoreMassimoSottoTesta.Text = coeff1
         ' The mean is the midpoint of max and min, e.g. 0.14 and 0.10 give 0.12.
         txtValoreMedioSottoTesta.Text = (coeff1 + coeff2) / 2
-        txtValoreMinimoSottoTesta.Text = Val(coeff2)
+        txtValoreMinimoSottoTesta.Text = coeff2
 
     End Sub
 
@@ -110,25 +109,25 @@ Public Class Form7
     ''' </summary>
     Private Sub ListBox2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox2.SelectedIndexChanged
         Dim matchString As String = ""
-        Dim selección As Integer
-        Dim fileReader As String
+        Dim scelta As Integer
+        Dim percorso As String
         Dim coeff1 As Double
         Dim coeff2 As Double
         Dim i As Integer
 
         i = 1
-        selección = ListBox2.SelectedIndex + 1
+        scelta = ListBox2.SelectedIndex + 1
 
 
-        fileReader = My.Computer.FileSystem.CurrentDirectory & "\database\virgola\coeff-attrito-materiali.txt"
+        percorso = My.Computer.FileSystem.CurrentDirectory & "\database\virgola\coeff-attrito-materiali.txt"
 
-        Using reader As New System.IO.StreamReader(fileReader)
+        Using reader As New System.IO.StreamReader(percorso)
             record1 = reader.ReadLine()
 
             Do While reader.EndOfStream <> True
                 record = reader.ReadLine()
 
-                If i = selección Then
+                If i = scelta Then
                     matchString = (record.Substring(0, 76))
                     coeff1 = (record.Substring(77, 8))
                     coeff2 = (record.Substring(90, 8))
@@ -138,9 +137,9 @@ Public Class Form7
 
         End Using
 
-        txtValoreMassimoFiletto.Text = Val(coeff1)
+        txtValoreMassimoFiletto.Text = coeff1
         txtValoreMedioFiletto.Text = (coeff1 + coeff2) / 2
-        txtValoreMinimoFiletto.Text = Val(coeff2)
+        txtValoreMinimoFiletto.Text = coeff2
 
     End Sub
 

@@ -62,32 +62,28 @@ Partial Public Class Form8
         TextBox40.Text = Math.Round(CDbl(txtPrecaricoMaxBullone.Text) * 0.25)
 
 
-        Dim vx As Integer = LineShape2.X1
-        Dim vc As Integer = LineShape2.Y2
-        Dim vw As Integer = LineShape2.X2
-        Dim iv As Integer = LineShape1.X2
-        ' The maximum preload bar is 359 px tall, so dell is newtons per pixel. Example: 50580 /
-        ' 359 = 140.9, and 30000 N is drawn as 213 px.
+        ' The maximum preload bar is 359 px tall, which sets the newtons per pixel. Example: 50580
+        ' / 359 = 140.9, and 30000 N is drawn as 213 px.
         Dim PreEl As Integer = 359
 
-        Dim dell As Double = Val(txtPrecaricoMaxBullone.Text) / PreEl
-        Dim PreMint As Double = Val(txtPrecaricoMinBullone.Text) / dell
+        Dim newtonPerPixel As Double = Val(txtPrecaricoMaxBullone.Text) / PreEl
+        Dim PreMint As Double = Val(txtPrecaricoMinBullone.Text) / newtonPerPixel
         RectangleShape1.Height = PreEl - PreMint
-        Dim PreAppMin As Double = Val(txtPrecaricoMinApplicazione.Text) / dell
+        Dim PreAppMin As Double = Val(txtPrecaricoMinApplicazione.Text) / newtonPerPixel
         ' The bars share a baseline at y = 500; Top = 500 − height makes them grow upward.
         RectangleShape2.Top = 500 - PreAppMin
         RectangleShape2.Height = PreAppMin
-        Dim Fape As Double = Val(txtValoreForzaAssialeEsterna.Text) / dell
+        Dim Fape As Double = Val(txtValoreForzaAssialeEsterna.Text) / newtonPerPixel
         RectangleShape3.Top = 500 - Fape
         RectangleShape3.Height = Fape
-        Dim Precap As Double = Val(txtValorePrecaricoAntiSlittamento.Text) / dell
+        Dim Precap As Double = Val(txtValorePrecaricoAntiSlittamento.Text) / newtonPerPixel
         RectangleShape4.Top = 500 - Precap
         RectangleShape4.Height = Precap
         ' Fepb is always 0, so RectangleShape5 has no height.
-        Dim Fepb As Double = 0 / dell
+        Dim Fepb As Double = 0 / newtonPerPixel
         RectangleShape5.Top = 500 - Fepb
         RectangleShape5.Height = Fepb
-        Dim Prefm As Double = Val(txtPrecaricoPerMotiviFunzionali.Text) / dell
+        Dim Prefm As Double = Val(txtPrecaricoPerMotiviFunzionali.Text) / newtonPerPixel
         RectangleShape6.Top = 500 - Prefm
         RectangleShape6.Height = Prefm
 
@@ -169,7 +165,7 @@ Partial Public Class Form8
             ' Layer stiffness is c × (π·a²/4 − AreaGambo) / b. Example: a 30, c 210000, AreaGambo
             ' 78.5, b 10 gives 628.36 × 210000 / 10 ≈ 13195560 N/mm. Ks is computed from the
             ' rounded text just written, so the text must be set first.
-            txtRigidezzaSez1.Text = Math.Round((c1 * (Val((a1 * a1) * Math.PI / 4) - Val(Replace(Form2.AreaGambo.Text, Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, ".")))) / b1)
+            txtRigidezzaSez1.Text = Math.Round((c1 * (a1 * a1 * Math.PI / 4 - Val(Replace(Form2.AreaGambo.Text, Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, ".")))) / b1)
             Ks1 = 1 / CDbl(txtRigidezzaSez1.Text)
 
         End If
@@ -187,7 +183,7 @@ Partial Public Class Form8
             txtRigidezzaSez2.Text = Math.Round((c2 * 8) * CDbl(Form2.AreaGambo.Text) / b2)
             Ks2 = 1 / CDbl(txtRigidezzaSez2.Text)
         Else
-            txtRigidezzaSez2.Text = Math.Round((c2 * (Val((a2 * a2) * Math.PI / 4) - Val(Replace(Form2.AreaGambo.Text, Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, ".")))) / b2)
+            txtRigidezzaSez2.Text = Math.Round((c2 * (a2 * a2 * Math.PI / 4 - Val(Replace(Form2.AreaGambo.Text, Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, ".")))) / b2)
             Ks2 = 1 / CDbl(txtRigidezzaSez2.Text)
 
         End If
@@ -205,7 +201,7 @@ Partial Public Class Form8
             txtRigidezzaSez3.Text = Math.Round((c3 * 8) * CDbl(Form2.AreaGambo.Text) / b3)
             Ks3 = 1 / CDbl(txtRigidezzaSez3.Text)
         Else
-            txtRigidezzaSez3.Text = Math.Round((c3 * (Val((a3 * a3) * Math.PI / 4) - Val(Replace(Form2.AreaGambo.Text, Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, ".")))) / b3)
+            txtRigidezzaSez3.Text = Math.Round((c3 * (a3 * a3 * Math.PI / 4 - Val(Replace(Form2.AreaGambo.Text, Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, ".")))) / b3)
             Ks3 = 1 / CDbl(txtRigidezzaSez3.Text)
 
         End If
@@ -225,7 +221,7 @@ Partial Public Class Form8
             txtRigidezzaSez4.Text = Math.Round((c4 * 8) * CDbl(Form2.AreaGambo.Text) / b4)
             Ks4 = 1 / CDbl(txtRigidezzaSez4.Text)
         Else
-            txtRigidezzaSez4.Text = Math.Round((c4 * (Val((a4 * a4) * Math.PI / 4) - Val(Replace(Form2.AreaGambo.Text, Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, ".")))) / b4)
+            txtRigidezzaSez4.Text = Math.Round((c4 * (a4 * a4 * Math.PI / 4 - Val(Replace(Form2.AreaGambo.Text, Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, ".")))) / b4)
             Ks4 = 1 / CDbl(txtRigidezzaSez4.Text)
 
         End If
@@ -244,7 +240,7 @@ Partial Public Class Form8
             txtRigidezzaSez5.Text = Math.Round((c5 * 8) * CDbl(Form2.AreaGambo.Text) / b5)
             Ks5 = 1 / CDbl(txtRigidezzaSez5.Text)
         Else
-            txtRigidezzaSez5.Text = Math.Round((c5 * (Val((a5 * a5) * Math.PI / 4) - Val(Replace(Form2.AreaGambo.Text, Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, ".")))) / b5)
+            txtRigidezzaSez5.Text = Math.Round((c5 * (a5 * a5 * Math.PI / 4 - Val(Replace(Form2.AreaGambo.Text, Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, ".")))) / b5)
             Ks5 = 1 / CDbl(txtRigidezzaSez5.Text)
 
         End If
@@ -262,7 +258,7 @@ Partial Public Class Form8
             txtRigidezzaSez6.Text = Math.Round((c6 * 8) * CDbl(Form2.AreaGambo.Text) / b6)
             Ks6 = 1 / CDbl(txtRigidezzaSez6.Text)
         Else
-            txtRigidezzaSez6.Text = Math.Round((c6 * (Val((a6 * a6) * Math.PI / 4) - Val(Replace(Form2.AreaGambo.Text, Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, ".")))) / b6)
+            txtRigidezzaSez6.Text = Math.Round((c6 * (a6 * a6 * Math.PI / 4 - Val(Replace(Form2.AreaGambo.Text, Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, ".")))) / b6)
             Ks6 = 1 / CDbl(txtRigidezzaSez6.Text)
 
         End If
@@ -332,41 +328,41 @@ Partial Public Class Form8
         If c1 = 0 And b1 = 0 Then
             A11 = 0
         ElseIf a1 = 0 Then
-            A11 = Math.Round(Val(80 * CDbl(Form2.AreaGambo.Text)) - Val(Form2.AreaGambo.Text))
+            A11 = Math.Round(80 * CDbl(Form2.AreaGambo.Text) - Val(Form2.AreaGambo.Text))
         Else
-            A11 = Math.Round(Val(a1 * a1 * Math.PI / 4) - Val(Ap0))
+            A11 = Math.Round(a1 * a1 * Math.PI / 4 - Ap0)
         End If
 
         If c2 = 0 And b2 = 0 Then
             A12 = 0
         ElseIf a2 = 0 Then
-            A12 = Math.Round(Val(80 * CDbl(Form2.AreaGambo.Text)) - Val(Form2.AreaGambo.Text))
+            A12 = Math.Round(80 * CDbl(Form2.AreaGambo.Text) - Val(Form2.AreaGambo.Text))
         Else
-            A12 = Math.Round(Val(a2 * a2 * Math.PI / 4) - Val(Ap1))
+            A12 = Math.Round(a2 * a2 * Math.PI / 4 - Ap1)
         End If
 
         If c3 = 0 And b3 = 0 Then
             A13 = 0
         ElseIf a3 = 0 Then
-            A13 = Math.Round(Val(80 * CDbl(Form2.AreaGambo.Text)) - Val(Form2.AreaGambo.Text))
+            A13 = Math.Round(80 * CDbl(Form2.AreaGambo.Text) - Val(Form2.AreaGambo.Text))
         Else
-            A13 = Math.Round(Val(a3 * a3 * Math.PI / 4) - Val(Ap2))
+            A13 = Math.Round(a3 * a3 * Math.PI / 4 - Ap2)
         End If
 
         If c4 = 0 And b4 = 0 Then
             A14 = 0
         ElseIf a4 = 0 Then
-            A14 = Math.Round(Val(80 * CDbl(Form2.AreaGambo.Text)) - Val(Form2.AreaGambo.Text))
+            A14 = Math.Round(80 * CDbl(Form2.AreaGambo.Text) - Val(Form2.AreaGambo.Text))
         Else
-            A14 = Math.Round(Val(a4 * a4 * Math.PI / 4) - Val(Ap3))
+            A14 = Math.Round(a4 * a4 * Math.PI / 4 - Ap3)
         End If
 
         If c5 = 0 And b5 = 0 Then
             A15 = 0
         ElseIf a5 = 0 Then
-            A15 = Math.Round(Val(80 * CDbl(Form2.AreaGambo.Text)) - Val(Form2.AreaGambo.Text))
+            A15 = Math.Round(80 * CDbl(Form2.AreaGambo.Text) - Val(Form2.AreaGambo.Text))
         Else
-            A15 = Math.Round(Val(a5 * a5 * Math.PI / 4) - Val(Ap4))
+            A15 = Math.Round(a5 * a5 * Math.PI / 4 - Ap4)
         End If
 
 
@@ -374,19 +370,19 @@ Partial Public Class Form8
             A16 = 0
 
         ElseIf a6 = 0 Then
-            A16 = Math.Round(Val(80 * CDbl(Form2.AreaGambo.Text)) - Val(Form2.AreaGambo.Text))
+            A16 = Math.Round(80 * CDbl(Form2.AreaGambo.Text) - Val(Form2.AreaGambo.Text))
         Else
 
             ' Rows 5 and 6 have no hole area computed, so the shank area is subtracted instead.
-            A16 = Math.Round(Val(a6 * a6 * Math.PI / 4) - Val(Form2.AreaGambo.Text))
+            A16 = Math.Round(a6 * a6 * Math.PI / 4 - Val(Form2.AreaGambo.Text))
         End If
 
         If c7 = 0 And b7 = 0 Then
             A17 = 0
         ElseIf a7 = 0 Then
-            A17 = Math.Round(Val(80 * CDbl(Form2.AreaGambo.Text)) - Val(Form2.AreaGambo.Text))
+            A17 = Math.Round(80 * CDbl(Form2.AreaGambo.Text) - Val(Form2.AreaGambo.Text))
         Else
-            A17 = Math.Round(Val(a7 * a7 * Math.PI / 4) - Val(Form2.AreaGambo.Text))
+            A17 = Math.Round(a7 * a7 * Math.PI / 4 - Val(Form2.AreaGambo.Text))
         End If
 
         ' This While block runs at most once, because it always ends in Exit While. It works as a
@@ -619,7 +615,7 @@ Partial Public Class Form8
         ' Torque in N·mm divided by 1000. Head friction acts at radius 1.3 × d/2 = 0.65·d, and
         ' 0.159 is 1/(2π) to three places. Example: F 41096.25, head and thread friction 0.12, d
         ' 10, P 1.5, d2 9.026 gives (32055.1 + 35529.3) / 1000 = 67.58.
-        Dim v As Double = Math.Round((Val(CDbl(txtPrecaricoSuggeritoStragegia1.Text) * CDbl(txtCoefficienteAttritoSottoTesta.Text) * 1.3 * (CDbl(txtDiametroBullone.Text) / 2)) + (Val(txtPrecaricoSuggeritoStragegia1.Text) * (Val((0.159 * CDbl(txtPassoFiletto.Text))) + Val(0.578 * CDbl(txtDiametroPrimitivo.Text) * CDbl(txtCoefficienteAttritoFiletto.Text))))) / 1000, 2)
+        Dim v As Double = Math.Round((CDbl(txtPrecaricoSuggeritoStragegia1.Text) * CDbl(txtCoefficienteAttritoSottoTesta.Text) * 1.3 * (CDbl(txtDiametroBullone.Text) / 2) + (Val(txtPrecaricoSuggeritoStragegia1.Text) * (0.159 * CDbl(txtPassoFiletto.Text) + 0.578 * CDbl(txtDiametroPrimitivo.Text) * CDbl(txtCoefficienteAttritoFiletto.Text)))) / 1000, 2)
         txtCoppiaSerraggioC1.Text = Math.Round(v + CDbl(Form2.txtCoppiaPrevalicazione.Text), 2)
         txtCaricoApplicatoCoppiaC1.Text = Math.Round(CDbl(txtPrecaricoSuggeritoStragegia1.Text) * alpha0, 2)
         ' Dividing by alpha0 raises the torque so that the share lost to the joint is made up.
@@ -732,9 +728,6 @@ Partial Public Class Form8
         Loop While ad <= 5
 
 
-        Dim hsezioni As Integer = 280
-        Dim hbullone As Integer = 360
-        Dim Ebullone As Double = Val(txtPrecaricoSuggeritoStragegia1.Text) / hsezioni
 
 
         ' Force–elongation triangle: x runs from 50 to 450 and is split at 400·alpha0; y runs from
@@ -816,10 +809,10 @@ Partial Public Class Form8
 
         ' Yield check: maximum admissible preload plus the bolt's share of the axial load must not
         ' exceed the yield preload. Example: 50580 + 719 = 51299 ≤ 53952.
-        If CDbl(txtValoreForzaAssialeEsterna.Text) * CDbl(Crigidezza) + CDbl(txtPrecaricoMaxAmmissibile.Text) <= CDbl(txtPrecaricoSnervamento.Text) Then
+        If CDbl(txtValoreForzaAssialeEsterna.Text) * Crigidezza + CDbl(txtPrecaricoMaxAmmissibile.Text) <= CDbl(txtPrecaricoSnervamento.Text) Then
             TextBox52.Text = "OK: Based on the entered data the total preload expected in the bolt (after the application of the external axial load) is lower than the direct force that would yield the fastener."
             TextBox52.BackColor = Color.LightGreen
-        ElseIf CDbl(txtValoreForzaAssialeEsterna.Text) * CDbl(Crigidezza) + CDbl(txtPrecaricoMaxAmmissibile.Text) > CDbl(txtPrecaricoSnervamento.Text) Then
+        ElseIf CDbl(txtValoreForzaAssialeEsterna.Text) * Crigidezza + CDbl(txtPrecaricoMaxAmmissibile.Text) > CDbl(txtPrecaricoSnervamento.Text) Then
             TextBox52.Text = "NOT OK: Based on the entered data the total preload expected in the bolt (after the application of the external axial load) is greater than the direct force that would yield the fastener. You may need to decrease the bolt preload using a lower safety factor in the property class selection form increasing the gap from the target stress value and the minimum yield stregth."
             TextBox52.BackColor = Color.OrangeRed
         End If

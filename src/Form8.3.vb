@@ -171,10 +171,10 @@ Partial Public Class Form8
         'GOODMAN (if force >0)
         Dim SeGoodman As Double
 
-        Dim dum As Double
+        Dim Se As Double
 
 
-        dum = TextBox13.Text
+        Se = TextBox13.Text
 
         ' A negative TextBox17 matches neither branch, so SeGoodman stays 0 and the result falls
         ' in the red band.
@@ -187,7 +187,7 @@ Partial Public Class Form8
             Dim GoodmanFactor As Double
             ' Slope is the value computed in the TextBox48 block, or the one left from an earlier
             ' run.
-            GoodmanFactor = (1 - SigmaFi / SigmaRottura) / (1 / dum + Slope / SigmaRottura)
+            GoodmanFactor = (1 - SigmaFi / SigmaRottura) / (1 / Se + Slope / SigmaRottura)
             SeGoodman = GoodmanFactor / Sigmaa
 
         End If
@@ -223,7 +223,7 @@ Partial Public Class Form8
 
         ' The scale makes Se span 170 px up from the baseline at y=270 and Sut span 500 px across.
         ' Example: Sut 800 gives 1.6 per pixel, so Sigmamean 400 lands at x=250.
-        Ytickmaxpos = dum / PixYpos
+        Ytickmaxpos = Se / PixYpos
         Xtickmaxpos = SigmaRottura / PixXpos
 
         ' LineShape10 drops from the working point to the baseline, and LineShape11 runs left from
@@ -298,8 +298,8 @@ L1:
         Dim totLs As Double
 
         ' Delta T is final minus initial, so a drop in temperature gives negative extensions.
-        Tfinal = CType(NumericUpDown1.Value, Double)
-        Tinitial = CType(NumericUpDown2.Value, Double)
+        Tfinal = NumericUpDown1.Value
+        Tinitial = NumericUpDown2.Value
 
         ' Options 1 and 3 run the same calculation. Each extension is coefficient × delta T ×
         ' column 2 of one of the first five rows of Form2.DataGridView1, so that grid must hold at
