@@ -212,16 +212,16 @@ errore:
 
     End Sub
 
-    Private Sub TextBox38_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtCoefficienteAttritoSottoTesta.TextChanged
+    Private Sub txtCoefficienteAttritoSottoTesta_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtCoefficienteAttritoSottoTesta.TextChanged
         ' This runs on every keystroke, so each typed dot raises the message again.
         If InStr(txtCoefficienteAttritoSottoTesta.Text, ".") > 0 Then MsgBox("Usare virgola come separatore decimali")
     End Sub
 
-    Private Sub TextBox37_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtCoefficienteAttritoFiletto.TextChanged
+    Private Sub txtCoefficienteAttritoFiletto_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtCoefficienteAttritoFiletto.TextChanged
         If InStr(txtCoefficienteAttritoFiletto.Text, ".") > 0 Then MsgBox("Usare virgola come separatore decimali")
     End Sub
 
-    Private Sub TextBox2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtCoefficienteSicurezza.TextChanged
+    Private Sub txtCoefficienteSicurezza_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtCoefficienteSicurezza.TextChanged
         If InStr(txtCoefficienteSicurezza.Text, ".") > 0 Then MsgBox("Usare virgola come separatore decimali")
     End Sub
 

@@ -209,12 +209,12 @@ Public Class Form12
     ''' Any change to the mean copies it into the chosen coefficient; the list handlers then put
     ''' back a checked maximum or minimum.
     ''' </summary>
-    Private Sub TextBox2_TextChanged(sender As Object, e As EventArgs) Handles txtCoefficienteAttritoTestaMedio.TextChanged
+    Private Sub txtCoefficienteAttritoTestaMedio_TextChanged(sender As Object, e As EventArgs) Handles txtCoefficienteAttritoTestaMedio.TextChanged
         txtCoefficienteAttritoSottoTesta.Text = txtCoefficienteAttritoTestaMedio.Text
 
     End Sub
 
-    Private Sub TextBox7_TextChanged(sender As Object, e As EventArgs) Handles txtCoefficienteAttritoFilettoMedio.TextChanged
+    Private Sub txtCoefficienteAttritoFilettoMedio_TextChanged(sender As Object, e As EventArgs) Handles txtCoefficienteAttritoFilettoMedio.TextChanged
         txtCoefficienteAttritoFiletto.Text = txtCoefficienteAttritoFilettoMedio.Text
     End Sub
 End Class

@@ -179,7 +179,7 @@ L3:
 
 
 
-    Private Sub TextBox44_TextChanged(sender As Object, e As EventArgs) Handles txtValoreForzaAssialeEsterna.TextChanged
+    Private Sub txtValoreForzaAssialeEsterna_TextChanged(sender As Object, e As EventArgs) Handles txtValoreForzaAssialeEsterna.TextChanged
         If InStr(txtValoreForzaAssialeEsterna.Text, ".") > 0 Then
             MsgBox("Use , as decimal separator")
         End If
@@ -189,13 +189,13 @@ L3:
 
     End Sub
 
-    Private Sub TextBox47_TextChanged(sender As Object, e As EventArgs) Handles txtPrecaricoPerMotiviFunzionali.TextChanged
+    Private Sub txtPrecaricoPerMotiviFunzionali_TextChanged(sender As Object, e As EventArgs) Handles txtPrecaricoPerMotiviFunzionali.TextChanged
         If InStr(txtPrecaricoPerMotiviFunzionali.Text, ".") > 0 Then
             MsgBox("Use , as decimal separator")
         End If
     End Sub
 
-    Private Sub TextBox39_TextChanged(sender As Object, e As EventArgs) Handles txtValorePrecaricoAntiSlittamento.TextChanged
+    Private Sub txtValorePrecaricoAntiSlittamento_TextChanged(sender As Object, e As EventArgs) Handles txtValorePrecaricoAntiSlittamento.TextChanged
         If InStr(txtValorePrecaricoAntiSlittamento.Text, ".") > 0 Then
             MsgBox("Use , as decimal separator")
         End If

@@ -15,13 +15,13 @@ Err_Handler:
         End If
     End Sub
 
-    Private Sub TextBox41_TextChanged(sender As Object, e As EventArgs) Handles txtCoeffienteAttritoTraSuperfici.TextChanged
+    Private Sub txtCoeffienteAttritoTraSuperfici_TextChanged(sender As Object, e As EventArgs) Handles txtCoeffienteAttritoTraSuperfici.TextChanged
         If InStr(txtCoeffienteAttritoTraSuperfici.Text, ".") > 0 Then
             MsgBox("Use , as decimal separator")
         End If
     End Sub
 
-    Private Sub TextBox40_TextChanged(sender As Object, e As EventArgs) Handles txtValoreForzaTrasversaleApplicata.TextChanged
+    Private Sub txtValoreForzaTrasversaleApplicata_TextChanged(sender As Object, e As EventArgs) Handles txtValoreForzaTrasversaleApplicata.TextChanged
         If InStr(txtValoreForzaTrasversaleApplicata.Text, ".") > 0 Then
             MsgBox("Use , as decimal separator")
         End If

@@ -8,7 +8,7 @@ Partial Public Class Form2
     ''' the outer diameter and head contact area, so manual edits to those two boxes last only until
     ''' the diameter changes again.
     ''' </summary>
-    Private Sub TextBox45_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtDiametroBullone.TextChanged
+    Private Sub txtDiametroBullone_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtDiametroBullone.TextChanged
         ' The outer diameter is taken as 1.5 times the bolt diameter. For example, 10 gives 15.
         ' Val returns 0 for empty or non-numeric text, so both derived boxes then show 0.
         txtDiametroEsterno.Text = Val(Replace(txtDiametroBullone.Text, Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator, ".")) * 1.5
@@ -60,7 +60,7 @@ Partial Public Class Form2
 
     End Sub
 
-    Private Sub TextBox13_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtModuloElasticita.TextChanged
+    Private Sub txtModuloElasticita_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtModuloElasticita.TextChanged
         ' InStr returns 0 when there is no dot. The check runs on every keystroke and also when
         ' text is set from a loaded file. A saved value containing a dot therefore raises this
         ' message once for each such field during loading.
@@ -69,62 +69,62 @@ Partial Public Class Form2
         End If
     End Sub
 
-    Private Sub TextBox11_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtLunghezzaBullone.TextChanged
+    Private Sub txtLunghezzaBullone_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtLunghezzaBullone.TextChanged
         If InStr(txtLunghezzaBullone.Text, ".") > 0 Then
             MsgBox("Use , as decimal separator")
 
         End If
     End Sub
 
-    Private Sub TextBox12_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtLunghezzaFilettatura.TextChanged
+    Private Sub txtLunghezzaFilettatura_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtLunghezzaFilettatura.TextChanged
         If InStr(txtLunghezzaFilettatura.Text, ".") > 0 Then
             MsgBox("Use , as decimal separator")
         End If
     End Sub
 
-    Private Sub TextBox38_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtCoefficienteAttritoSottoTesta.TextChanged
+    Private Sub txtCoefficienteAttritoSottoTesta_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtCoefficienteAttritoSottoTesta.TextChanged
         If InStr(txtCoefficienteAttritoSottoTesta.Text, ".") > 0 Then
             MsgBox("Use , as decimal separator")
         End If
     End Sub
 
-    Private Sub TextBox37_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtCoefficienteAttritoFiletto.TextChanged
+    Private Sub txtCoefficienteAttritoFiletto_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtCoefficienteAttritoFiletto.TextChanged
         If InStr(txtCoefficienteAttritoFiletto.Text, ".") > 0 Then
             MsgBox("Use , as decimal separator")
         End If
     End Sub
 
-    Private Sub TextBox36_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtCoppiaPrevalicazione.TextChanged
+    Private Sub txtCoppiaPrevalicazione_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtCoppiaPrevalicazione.TextChanged
         If InStr(txtCoppiaPrevalicazione.Text, ".") > 0 Then
             MsgBox("Use , as decimal separator")
         End If
     End Sub
 
-    Private Sub TextBox44_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtValoreForzaAssialeEsterna.TextChanged
+    Private Sub txtValoreForzaAssialeEsterna_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtValoreForzaAssialeEsterna.TextChanged
         If InStr(txtValoreForzaAssialeEsterna.Text, ".") > 0 Then
             MsgBox("Use , as decimal separator")
         End If
     End Sub
 
-    Private Sub TextBox47_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtPrecaricoPerMotiviFunzionali.TextChanged
+    Private Sub txtPrecaricoPerMotiviFunzionali_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtPrecaricoPerMotiviFunzionali.TextChanged
         If InStr(txtPrecaricoPerMotiviFunzionali.Text, ".") > 0 Then
             MsgBox("Use , as decimal separator")
         End If
     End Sub
 
-    Private Sub TextBox41_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtCoeffienteAttritoTraSuperfici.TextChanged
+    Private Sub txtCoeffienteAttritoTraSuperfici_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtCoeffienteAttritoTraSuperfici.TextChanged
         If InStr(txtCoeffienteAttritoTraSuperfici.Text, ".") > 0 Then
             MsgBox("Use , as decimal separator")
         End If
     End Sub
 
-    Private Sub TextBox40_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtValoreForzaTrasversaleApplicata.TextChanged
+    Private Sub txtValoreForzaTrasversaleApplicata_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtValoreForzaTrasversaleApplicata.TextChanged
         If InStr(txtValoreForzaTrasversaleApplicata.Text, ".") > 0 Then
             MsgBox("Use , as decimal separator")
         End If
     End Sub
 
-    Private Sub TextBox39_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtValorePrecaricoEvitareSlittamento.TextChanged
+    Private Sub txtValorePrecaricoEvitareSlittamento_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtValorePrecaricoEvitareSlittamento.TextChanged
         If InStr(txtValorePrecaricoEvitareSlittamento.Text, ".") > 0 Then
             MsgBox("Use , as decimal separator")
         End If
@@ -190,11 +190,11 @@ Partial Public Class Form2
 
     End Sub
 
-    Private Sub TextBox5_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtDiametroEsterno.TextChanged
+    Private Sub txtDiametroEsterno_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtDiametroEsterno.TextChanged
 
     End Sub
 
-    Private Sub TextBox6_TextChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox6.TextChanged
+    Private Sub TextBox6_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox6.TextChanged
 
     End Sub
 
@@ -202,7 +202,7 @@ Partial Public Class Form2
 
     End Sub
 
-    Private Sub TextBox5_TextChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox5.TextChanged
+    Private Sub TextBox5_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox5.TextChanged
 
     End Sub
 

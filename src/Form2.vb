@@ -48,7 +48,7 @@ Partial Public Class Form2
         txtValorePrecaricoEvitareSlittamento.Text = finalvalue3
     End Sub
 
-    Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtPassoFiletto.TextChanged
+    Private Sub txtPassoFiletto_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtPassoFiletto.TextChanged
 
     End Sub
     Private Sub ADOBindingSource_CurrentChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -327,7 +327,7 @@ Err_Handler:
 
     End Sub
 
-    Private Sub TextBox6_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtStressAmmissibile.TextChanged
+    Private Sub txtStressAmmissibile_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtStressAmmissibile.TextChanged
     End Sub
 
     Private Sub GroupBox3_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GroupBox3.Enter

@@ -181,11 +181,11 @@ Public Class Form7
     ''' Every new material selection changes the mean box, which resets the summary to the mean
     ''' whatever radio button is checked. The radio buttons only take effect when clicked.
     ''' </summary>
-    Private Sub TextBox2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtValoreMedioSottoTesta.TextChanged
+    Private Sub txtValoreMedioSottoTesta_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtValoreMedioSottoTesta.TextChanged
         txtCoefficienteAttritoSottoTesta.Text = txtValoreMedioSottoTesta.Text
     End Sub
 
-    Private Sub TextBox7_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtValoreMedioFiletto.TextChanged
+    Private Sub txtValoreMedioFiletto_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtValoreMedioFiletto.TextChanged
         txtCoefficienteAttritoFiletto.Text = txtValoreMedioFiletto.Text
     End Sub
 

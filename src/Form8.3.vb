@@ -13,7 +13,7 @@ Partial Public Class Form8
 
     End Sub
 
-    Private Sub TextBox26_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtPrecaricoMinBullone.TextChanged
+    Private Sub txtPrecaricoMinBullone_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtPrecaricoMinBullone.TextChanged
 
     End Sub
 
@@ -25,7 +25,7 @@ Partial Public Class Form8
 
     End Sub
 
-    Private Sub TextBox27_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtPrecaricoMaxBullone.TextChanged
+    Private Sub txtPrecaricoMaxBullone_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtPrecaricoMaxBullone.TextChanged
 
     End Sub
 
