@@ -5,7 +5,7 @@ Partial Class Form8
     'Può essere modificata in Progettazione Windows Form.  
     'Non modificarla nell'editor del codice.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart3()
+    Private Sub InitializeBoltAnalysisTab()
         '
         'txtPrecaricoMinBullone
         '

@@ -20,7 +20,7 @@ Partial Class Form8
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
-    'The procedure is split: InitializeComponentPart1 to InitializeComponentPart6 set the properties.
+    'The procedure is split: the six procedures called at its end, each named by what it lays out, set the properties.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.btnCaptureAndPrintPanel14 = New System.Windows.Forms.Button()
@@ -469,18 +469,18 @@ Partial Class Form8
         Me.Panel16.SuspendLayout()
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
-        InitializeComponentPart1()
-        InitializeComponentPart2()
-        InitializeComponentPart3()
-        InitializeComponentPart4()
-        InitializeComponentPart5()
-        InitializeComponentPart6()
+        InitializeStiffnessTabAndSaveButtons()
+        InitializeForcesAndBearingTabs()
+        InitializeBoltAnalysisTab()
+        InitializeTorqueFatigueThermalTabs()
+        InitializeThermalAndDrawingTabs()
+        InitializeWindow()
         Me.PerformLayout()
 
     End Sub
 
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart1()
+    Private Sub InitializeStiffnessTabAndSaveButtons()
         '
         'TabPage6
         '

@@ -5,7 +5,7 @@ Partial Class Form8
     'Può essere modificata in Progettazione Windows Form.  
     'Non modificarla mediante l'editor del codice.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart4()
+    Private Sub InitializeTorqueFatigueThermalTabs()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form8))
         Me.TabControl1.Location = New System.Drawing.Point(16, 15)
         Me.TabControl1.Margin = New System.Windows.Forms.Padding(4)

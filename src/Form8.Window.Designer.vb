@@ -5,7 +5,7 @@ Partial Class Form8
     'Può essere modificata in Progettazione Windows Form.  
     'Non modificarla nella finestra di modifica del codice.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart6()
+    Private Sub InitializeWindow()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form8))
         Me.RectangleShape12.Size = New System.Drawing.Size(0, 23)
         Me.RectangleShape11.BackColor = System.Drawing.Color.Gainsboro
