@@ -40,6 +40,7 @@ Public Class Form13
 
         Dim k As Double
         Dim StrDB1, StrDB2, StrDB3 As String
+        Dim percorso As String
 
         Dim i As Long
         For i = 1 To 5000
@@ -65,10 +66,10 @@ Public Class Form13
 
         ' This path is relative to the current directory, which the start sets to the program
         ' folder.
-        StrDB3 = My.Computer.FileSystem.CurrentDirectory & "\database\virgola\Iso-724.txt"
+        percorso = My.Computer.FileSystem.CurrentDirectory & "\database\virgola\Iso-724.txt"
 
         txtBulloneSuggeritoPerClasse8.Text = ""
-        Using db1Stream As New System.IO.StreamReader(StrDB3)
+        Using db1Stream As New System.IO.StreamReader(percorso)
 
             ' The first line of the table is a header and is skipped.
             sLinedb = db1Stream.ReadLine()
@@ -106,10 +107,8 @@ Public Class Form13
 
 
 
-        ' StrDB3 still holds the table path here. It is overwritten with a size only inside the
-        ' last loop.
         txtBulloneSuggeritoPerClasse10.Text = ""
-        Using db2Stream As New System.IO.StreamReader(StrDB3)
+        Using db2Stream As New System.IO.StreamReader(percorso)
 
             sLinedb = db2Stream.ReadLine()
 
@@ -143,7 +142,7 @@ Public Class Form13
 
 
         txtBulloneSuggeritoPerClasse12.Text = ""
-        Using db3Stream As New System.IO.StreamReader(StrDB3)
+        Using db3Stream As New System.IO.StreamReader(percorso)
 
             sLinedb = db3Stream.ReadLine()
 

@@ -143,9 +143,9 @@ Partial Public Class Form8
 
             Fa = Crigidezza * (txtValoreForzaAssialeEsterna.Text - TextBox17.Text) / 2
 
-            ' CDbl is needed here for the same reason; the subtraction above converts its operands
-            ' to numbers by itself. Example: C 0.2, external load 10000, TextBox17 0 and preload
-            ' 20000 give Fa 1000 and Fmean 21000.
+            ' CDbl is needed here: "+" between two texts would join them. The subtraction above
+            ' converts its operands to numbers by itself. Example: C 0.2, external load 10000,
+            ' TextBox17 0 and preload 20000 give Fa 1000 and Fmean 21000.
             Fmean = Crigidezza * (CDbl(txtValoreForzaAssialeEsterna.Text) + CDbl(TextBox17.Text)) / 2 + CDbl(TextBox48.Text)
             MsgBox(TextBox48.Text)
 

@@ -531,7 +531,6 @@ Partial Public Class Form8
 
 
         ' Add the text from each textbox with line breaks between paragraphs
-        ' Add the text from each textbox with line breaks between paragraphs
         textToPrint &= "Project name: " & TextBox55.Text & Environment.NewLine
 
         ' BOLTED JOINT
